@@ -1,0 +1,57 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OpenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TestDetailsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RealTimeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GraphsToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents GeneralToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadcellsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AnalogsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MixtureToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EGTToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CANOBDToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents MathChannelsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DebugToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GroupBox53 As GroupBox
+    Friend WithEvents Label175 As Label
+    Friend WithEvents NumericUpDown25 As NumericUpDown
+    Friend WithEvents TextBox171 As TextBox
+    Friend WithEvents TextBox172 As TextBox
+    Friend WithEvents TextBox173 As TextBox
+    Friend WithEvents TextBox174 As TextBox
+    Friend WithEvents TextBox175 As TextBox
+    Friend WithEvents TextBoxAnalog4C1 As TextBox
+    Friend WithEvents TextBoxAnalog4C2 As TextBox
+    Friend WithEvents TextBox178 As TextBox
+    Friend WithEvents TextBox179 As TextBox
+    Friend WithEvents TextBox180 As TextBox
+    Friend WithEvents TextBox181 As TextBox
+    Friend WithEvents TextBox182 As TextBox
+    Friend WithEvents TextBoxAnalog4V1 As TextBox
+    Friend WithEvents Label176 As Label
+    Friend WithEvents TextBoxAnalog4V2 As TextBox
+    Friend WithEvents Analog4ConvLabel As Label
+    Friend WithEvents Label178 As Label
+    Friend WithEvents Label179 As Label
+    Friend WithEvents TextBoxAnalogName4 As TextBox
+    Friend WithEvents Label180 As Label
+    Friend WithEvents GroupBox44 As GroupBox
+    Friend WithEvents Label169 As Label
+    Friend WithEvents NumericUpDown24 As NumericUpDown
+    Friend WithEvents TextBox156 As TextBox
+    Friend WithEvents TextBox157 As TextBox
+    Friend WithEvents TextBox158 As TextBox
+    Friend WithEvents TextBox159 As TextBox
+    Friend WithEvents TextBox160 As TextBox
+    Friend WithEvents TextBoxAnalog3C1 As TextBox
+    Friend WithEvents TextBoxAnalog3C2 As TextBox
+    Friend WithEvents TextBox163 As TextBox
+    Friend WithEvents TextBox164 As TextBox
+    Friend WithEvents TextBox165 As TextBox
+    Friend WithEvents TextBox166 As TextBox
+    Friend WithEvents TextBox167 As TextBox
+    Friend WithEvents TextBoxAnalog3V1 As TextBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelAnalog4 As Label
+    Friend WithEvents LabelAnalog3 As Label
+    Friend WithEvents LabelAnalog1 As Label
+    Friend WithEvents LabelAnalog2 As Label
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents LabelBrakeManual As Label
+    Friend WithEvents LabelRampOn As Label
+    Friend WithEvents LabelBrakeOn As Label
+    Friend WithEvents LabelBrakeRamp As Label
+    Friend WithEvents LabelBrakeTarget As Label
+    Friend WithEvents LabelBrakeLimiter As Label
+    Friend WithEvents Datafiles2And3CannotBeSavedAsTheyAreForComparisonPurpuseOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox30 As GroupBox
+    Friend WithEvents LabelDynamic2R As Label
+    Friend WithEvents LabelBrakeTemp2R As Label
+    Friend WithEvents LabelBrakeDuty2R As Label
+    Friend WithEvents LabelRPM2R As Label
+    Friend WithEvents LabelTorque2R As Label
+    Friend WithEvents LabelLoadCell2R As Label
+    Friend WithEvents Label43 As Label
+    Friend WithEvents TextBoxLoadCell2RTorque4 As TextBox
+    Friend WithEvents TextBoxLoadCell2RTorque5 As TextBox
+    Friend WithEvents TextBoxLoadCell2RRaw5 As TextBox
+    Friend WithEvents Label56 As Label
+    Friend WithEvents TextBoxLoadCell2RRaw6 As TextBox
+    Friend WithEvents Label57 As Label
+    Friend WithEvents TextBoxLoadCell2RRaw2 As TextBox
+    Friend WithEvents TextBoxLoadCell2RTorque6 As TextBox
+    Friend WithEvents TextBoxLoadCell2RTorque2 As TextBox
+    Friend WithEvents TextBoxLoadCell2RRaw4 As TextBox
+    Friend WithEvents TextBoxLoadCell2RTorque1 As TextBox
+    Friend WithEvents Label58 As Label
+    Friend WithEvents TextBoxLoadCell2RRaw7 As TextBox
+    Friend WithEvents TextBoxLoadCell2RRaw1 As TextBox
+    Friend WithEvents TextBoxLoadCell2RRaw3 As TextBox
+    Friend WithEvents TextBoxLoadCell2RTorque7 As TextBox
+    Friend WithEvents TextBoxLoadCell2RTorque3 As TextBox
+    Friend WithEvents GroupBox12 As GroupBox
+    Friend WithEvents LabelDynamic1R As Label
+    Friend WithEvents LabelTorque1R As Label
+    Friend WithEvents LabelLoadCell1R As Label
+    Friend WithEvents LabelBrakeTemp1R As Label
+    Friend WithEvents LabelBrakeDuty1R As Label
+    Friend WithEvents LabelRPM1R As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents TextBoxLoadCell1RTorque4 As TextBox
+    Friend WithEvents TextBoxLoadCell1RTorque5 As TextBox
+    Friend WithEvents TextBoxLoadCell1RRaw5 As TextBox
+    Friend WithEvents Label38 As Label
+    Friend WithEvents TextBoxLoadCell1RRaw6 As TextBox
+    Friend WithEvents Label39 As Label
+    Friend WithEvents TextBoxLoadCell1RRaw2 As TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonDIN As RadioButton
+    Friend WithEvents RadioButtonManualFactor As RadioButton
+    Friend WithEvents RichTextBoxNameFile As RichTextBox
+    Friend WithEvents GroupBox46 As GroupBox
+    Friend WithEvents TextBoxWaitingTime As TextBox
+    Friend WithEvents TextBoxEngineMaxRPM As TextBox
+    Friend WithEvents Label114 As Label
+    Friend WithEvents Label148 As Label
+    Friend WithEvents GroupBox47 As GroupBox
+    Friend WithEvents Label124 As Label
+    Friend WithEvents TextBoxBrakeMaxRPM As TextBox
+    Friend WithEvents TextBoxDValue As TextBox
+    Friend WithEvents TextBoxIValue As TextBox
+    Friend WithEvents Label200 As Label
+    Friend WithEvents Label201 As Label
+    Friend WithEvents Label202 As Label
+    Friend WithEvents TextBoxPValue As TextBox
+    Friend WithEvents GroupBox40 As GroupBox
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label98 As Label
+    Friend WithEvents NumericUpDownRatio As NumericUpDown
+    Friend WithEvents NumericUpDownTargetRPM As NumericUpDown
+    Friend WithEvents LabelRPMChannel As Label
+    Friend WithEvents ButtonRatio As Button
+    Friend WithEvents GroupBox28 As GroupBox
+    Friend WithEvents Label25 As Label
+    Friend WithEvents TextBoxRPMStep As TextBox
+    Friend WithEvents TextBoxBrakeRamp As NumericUpDown
+    Friend WithEvents MultipointRampRadioButton15 As RadioButton
+    Friend WithEvents DrivesSimulationRadioButton16 As RadioButton
+    Friend WithEvents Label96 As Label
+    Friend WithEvents RadioButton17 As RadioButton
+    Friend WithEvents Label24 As Label
+    Friend WithEvents SaveDynoConfigurationFileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LabelT3 As Label
+    Friend WithEvents LabelP3 As Label
+    Friend WithEvents LabelT2 As Label
+    Friend WithEvents LabelP2 As Label
+    Friend WithEvents LabelT1 As Label
+    Friend WithEvents LabelP1 As Label
+    Friend WithEvents TextBoxEngineMaxPower As TextBox
+    Friend WithEvents Label29 As Label
+    Friend WithEvents TextBoxRegMin As TextBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents ToolStripMenuItem38 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem39 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem53 As ToolStripMenuItem
+End Class

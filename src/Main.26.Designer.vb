@@ -1,0 +1,60 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Hub2RTemp3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hub1LTorque3ToolStripMenuItem325 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hub1RTorque3ToolStripMenuItem326 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hub2LTorque3ToolStripMenuItem327 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hub2RTorque3ToolStripMenuItem328 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hub1LBrakeDuty3ToolStripMenuItem329 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hub1RBrakeDuty3ToolStripMenuItem330 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hub2LBrakeDuty3ToolStripMenuItem331 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Hub2RBrakeDuty3ToolStripMenuItem332 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DemoModeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BootloaderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelS2 As System.Windows.Forms.Label
+    Friend WithEvents LabelS1 As System.Windows.Forms.Label
+    Friend WithEvents LabelS0 As System.Windows.Forms.Label
+    Friend WithEvents LabelT1T As System.Windows.Forms.Label
+    Friend WithEvents LabelP1T As System.Windows.Forms.Label
+    Friend WithEvents LabelTemprpm As System.Windows.Forms.Label
+    Friend WithEvents LabelSeries As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxY2Max As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxY2Min As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxY1Max As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxY1Min As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonAuto2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonScale As System.Windows.Forms.Button
+    Friend WithEvents ButtonAuto1 As System.Windows.Forms.Button
+    Friend WithEvents LabelLosses As System.Windows.Forms.Label
+    Friend WithEvents LineTimer As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents AnalogVoltCorrNumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents TempCorrNumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents BarocorrNumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents TireDragCoeffNumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TireRadiusNumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WeightNumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents AirFrictionCoeffNumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents FrontalAreaNumericUpDown1 As System.Windows.Forms.NumericUpDown
+
+End Class

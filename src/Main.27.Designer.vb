@@ -1,0 +1,59 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents IdleTimer As System.Windows.Forms.Timer
+    Friend WithEvents VehicleSpeed1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VehicleSpeed2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VehicleSpeed3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BuVehicleSpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LlVehiclespeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UlVehiclespeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UrVehicleSpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SlVehicleSpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LrVehicleSpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents SelviliaMonitorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ValintatestiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComboBoxAnalog1CalibSel As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxAnalog4CalibSel As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxAnalog3CalibSel As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxAnalog2CalibSel As System.Windows.Forms.ComboBox
+    Friend WithEvents TabAllData As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelAllDataL1RPMLbl As System.Windows.Forms.Label
+    Friend WithEvents AllLiveDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LabelAllDataL1RPMVal As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataR2RPMVal As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataR2RPMLbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataL2RPMVal As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataL2RPMLbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataR1RPMVal As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataR1RPMLbl As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelAllDataLambda4Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda4Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda3Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda3Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda2Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda2Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda1Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda1Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda12Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda12Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda11Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda11Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda10Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda10Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda9Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda9Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda8Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda8Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda7Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda7Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda6Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda6Lbl As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda5Val As System.Windows.Forms.Label
+    Friend WithEvents LabelAllDataLambda5Lbl As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,8 @@
+Partial Public Class Main
+    Inherits Form
+
+#Region "Form Generated"
+
+#End Region
+
+End Class
