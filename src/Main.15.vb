@@ -25,9 +25,9 @@ Partial Public Class Main
 
         ' The folder path is built from the four Text values. CreateDirectory makes every missing
         ' level from the root down to the session folder.
-        If Not Directory.Exists("c:\Selvilia\Datafiles\" + ComboBoxMake.Text + "\" + ComboBoxModel.Text + "\" + ComboBoxName.Text + "\" + ComboBoxSession.Text) Then
+        If Not Directory.Exists(LocalPath("c:\Selvilia\Datafiles\" + ComboBoxMake.Text + "\" + ComboBoxModel.Text + "\" + ComboBoxName.Text + "\" + ComboBoxSession.Text)) Then
 
-            Directory.CreateDirectory("c:\Selvilia\Datafiles\" + ComboBoxMake.Text + "\" + ComboBoxModel.Text + "\" + ComboBoxName.Text + "\" + ComboBoxSession.Text)
+            Directory.CreateDirectory(LocalPath("c:\Selvilia\Datafiles\" + ComboBoxMake.Text + "\" + ComboBoxModel.Text + "\" + ComboBoxName.Text + "\" + ComboBoxSession.Text))
 
         End If
 
@@ -35,7 +35,7 @@ Partial Public Class Main
         ' OpenMode.Output creates the file or empties an existing one, and every PrintLine below
         ' writes to file number 1, so that number must not already be open elsewhere when this
         ' runs.
-        FileOpen(1, fileName, OpenMode.Output)
+        FileOpen(1, LocalPath(fileName), OpenMode.Output)
 
         PrintLine(1, "SELVILIA DATAFILE")
 
@@ -502,11 +502,11 @@ Partial Public Class Main
         ' dialog starts at the root of the data files.
         If ComboBoxMake.Text <> "" And ComboBoxModel.Text <> "" And ComboBoxName.Text <> "" And ComboBoxSession.Text <> "" Then
 
-            MyDialog.InitialDirectory = "c:\Selvilia\Datafiles\" + ComboBoxMake.Text + "\" + ComboBoxModel.Text + "\" + ComboBoxName.Text + "\" + ComboBoxSession.Text
+            MyDialog.InitialDirectory = LocalPath("c:\Selvilia\Datafiles\" + ComboBoxMake.Text + "\" + ComboBoxModel.Text + "\" + ComboBoxName.Text + "\" + ComboBoxSession.Text)
 
         Else
 
-            MyDialog.InitialDirectory = "c:\Selvilia\Datafiles\"
+            MyDialog.InitialDirectory = LocalPath("c:\Selvilia\Datafiles\")
 
         End If
 

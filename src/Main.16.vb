@@ -26,9 +26,9 @@ Partial Public Class Main
         ' All four customer fields must be filled to open the dialog in that customer's session
         ' folder; otherwise it opens at the base datafile folder.
         If (ComboBoxMake.Text <> "" And ComboBoxModel.Text <> "" And ComboBoxName.Text <> "" And ComboBoxSession.Text <> "") Then
-            OFD.InitialDirectory = "c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text & "\" & ComboBoxSession.Text
+            OFD.InitialDirectory = LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text & "\" & ComboBoxSession.Text)
         Else
-            OFD.InitialDirectory = "c:\Selvilia\Datafiles\"
+            OFD.InitialDirectory = LocalPath("c:\Selvilia\Datafiles\")
         End If
         Dim ReadText As StreamReader
         Dim ReadLine As String
@@ -142,7 +142,7 @@ Partial Public Class Main
         Dim ReadLine As String
         Dim lineReaded() As String
 
-        ReadText = File.OpenText(fileName) 'tant que je suis pas à la fin du fichier
+        ReadText = File.OpenText(LocalPath(fileName)) 'tant que je suis pas à la fin du fichier
 
         ' Only series 0 and the notes are reset. Every other control keeps its current value when
         ' the file has no section for it.

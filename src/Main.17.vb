@@ -13,9 +13,9 @@ Partial Public Class Main
     Private Sub Datafile3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Datafile3ToolStripMenuItem.Click
         Dim Dialog As New Windows.Forms.OpenFileDialog With {.Filter = "Fichier Selvilia Datafile (*.SelviliaDatafile)|*.SelviliaDatafile", .RestoreDirectory = True}
         If ComboBoxMake.Text <> "" And ComboBoxModel.Text <> "" And ComboBoxName.Text <> "" And ComboBoxSession.Text <> "" Then
-            Dialog.InitialDirectory = "c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text & "\" & ComboBoxSession.Text
+            Dialog.InitialDirectory = LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text & "\" & ComboBoxSession.Text)
         Else
-            Dialog.InitialDirectory = "c:\Selvilia\Datafiles\"
+            Dialog.InitialDirectory = LocalPath("c:\Selvilia\Datafiles\")
         End If
         If Dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim Reader As IO.StreamReader = IO.File.OpenText(Dialog.FileName)
@@ -211,11 +211,11 @@ Partial Public Class Main
         ComboBoxSession.Items.Clear()
 
         ' Each make is the last path segment of an immediate subfolder of the datafile root.
-        For Each Directory In IO.Directory.GetDirectories("c:\Selvilia\Datafiles")
-            ComboBoxMake.Items.Add(Directory.Split(CChar("\")).Last)
+        For Each Directory In IO.Directory.GetDirectories(LocalPath("c:\Selvilia\Datafiles"))
+            ComboBoxMake.Items.Add(IO.Path.GetFileName(Directory))
         Next
 
-        Dim Reader As IO.StreamReader = IO.File.OpenText("c:\Selvilia\Licence\Licence.SelviliaLicence")
+        Dim Reader As IO.StreamReader = IO.File.OpenText(LocalPath("c:\Selvilia\Licence\Licence.SelviliaLicence"))
         Licence = Reader.ReadLine
         Reader.Close()
 
@@ -271,23 +271,23 @@ Version0:
         ComboBoxName.Items.Clear()
         ComboBoxSession.Items.Clear()
 
-        For Each Directory In IO.Directory.GetDirectories("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\")
-            ComboBoxModel.Items.Add(Directory.Split(CChar("\")).Last)
+        For Each Directory In IO.Directory.GetDirectories(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\"))
+            ComboBoxModel.Items.Add(IO.Path.GetFileName(Directory))
         Next
     End Sub
     Private Sub Name_Initialize(sender As Object, e As EventArgs) Handles ComboBoxModel.SelectedIndexChanged
         ComboBoxName.Items.Clear()
         ComboBoxSession.Items.Clear()
 
-        For Each Directory In IO.Directory.GetDirectories("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text)
-            ComboBoxName.Items.Add(Directory.Split(CChar("\")).Last)
+        For Each Directory In IO.Directory.GetDirectories(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text))
+            ComboBoxName.Items.Add(IO.Path.GetFileName(Directory))
         Next
     End Sub
     Private Sub Session_Initialize(sender As Object, e As EventArgs) Handles ComboBoxName.SelectedIndexChanged
         ComboBoxSession.Items.Clear()
 
-        For Each Directory In IO.Directory.GetDirectories("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text)
-            ComboBoxSession.Items.Add(Directory.Split(CChar("\")).Last)
+        For Each Directory In IO.Directory.GetDirectories(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text))
+            ComboBoxSession.Items.Add(IO.Path.GetFileName(Directory))
         Next
     End Sub
     ''' <summary>
@@ -295,8 +295,8 @@ Version0:
     ''' which refills the level below.
     ''' </summary>
     Private Sub ButtonNewMake_Click(sender As Object, e As EventArgs) Handles ButtonNewMake.Click
-        If IO.Directory.Exists("c:\Selvilia\Datafiles\" & ComboBoxMake.Text) = False Then
-            IO.Directory.CreateDirectory("c:\Selvilia\Datafiles\" & ComboBoxMake.Text)
+        If IO.Directory.Exists(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text)) = False Then
+            IO.Directory.CreateDirectory(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text))
             ComboBoxMake.Items.Add(ComboBoxMake.Text)
             ComboBoxMake.SelectedIndex = ComboBoxMake.Items.Count - 1
         Else
@@ -306,8 +306,8 @@ Version0:
     Private Sub ButtonNewModel_Click(sender As Object, e As EventArgs) Handles ButtonNewModel.Click
         ' The make folder is part of the path, so a model folder is created under the make
         ' currently typed. Name and session follow the same rule.
-        If IO.Directory.Exists("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text) = False Then
-            IO.Directory.CreateDirectory("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text)
+        If IO.Directory.Exists(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text)) = False Then
+            IO.Directory.CreateDirectory(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text))
             ComboBoxModel.Items.Add(ComboBoxModel.Text)
             ComboBoxModel.SelectedIndex = ComboBoxModel.Items.Count - 1
         Else
@@ -315,8 +315,8 @@ Version0:
         End If
     End Sub
     Private Sub ButtonNewName_Click(sender As Object, e As EventArgs) Handles ButtonNewName.Click
-        If IO.Directory.Exists("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text) = False Then
-            IO.Directory.CreateDirectory("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text)
+        If IO.Directory.Exists(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text)) = False Then
+            IO.Directory.CreateDirectory(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text))
             ComboBoxName.Items.Add(ComboBoxName.Text)
             ComboBoxName.SelectedIndex = ComboBoxName.Items.Count - 1
         Else
@@ -324,8 +324,8 @@ Version0:
         End If
     End Sub
     Private Sub ButtonNewSession_Click(sender As Object, e As EventArgs) Handles ButtonNewSession.Click
-        If IO.Directory.Exists("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text & "\" & ComboBoxSession.Text) = False Then
-            IO.Directory.CreateDirectory("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text & "\" & ComboBoxSession.Text)
+        If IO.Directory.Exists(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text & "\" & ComboBoxSession.Text)) = False Then
+            IO.Directory.CreateDirectory(LocalPath("c:\Selvilia\Datafiles\" & ComboBoxMake.Text & "\" & ComboBoxModel.Text & "\" & ComboBoxName.Text & "\" & ComboBoxSession.Text))
             ComboBoxSession.Items.Add(ComboBoxSession.Text)
             ComboBoxSession.SelectedIndex = ComboBoxSession.Items.Count - 1
         Else

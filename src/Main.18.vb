@@ -129,13 +129,13 @@ Partial Public Class Main
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
-        Dim image As Image = System.Drawing.Image.FromFile("C:\selvilia\logos\Selvilia.jpg")
+        Dim image As Image = System.Drawing.Image.FromFile(LocalPath("C:\selvilia\logos\Selvilia.jpg"))
         e.Graphics.DrawImage(image, New Point(35, 0))
         ' Image.FromFile keeps the file locked until the image is disposed. Releasing it here lets
         ' the logo be replaced while the program runs.
         image.Dispose()
 
-        Dim image2 As Image = System.Drawing.Image.FromFile("C:\selvilia\logos\Customer.jpg")
+        Dim image2 As Image = System.Drawing.Image.FromFile(LocalPath("C:\selvilia\logos\Customer.jpg"))
         e.Graphics.DrawImage(image2, New Point(265, 0))
         image2.Dispose()
 
@@ -206,18 +206,18 @@ Partial Public Class Main
         Next
 
         ' The charts folder has to exist before SaveImage writes into it.
-        If System.IO.Directory.Exists("c:\Selvilia\Charts\") = False Then
-            System.IO.Directory.CreateDirectory("c:\Selvilia\Charts\")
+        If System.IO.Directory.Exists(LocalPath("c:\Selvilia\Charts\")) = False Then
+            System.IO.Directory.CreateDirectory(LocalPath("c:\Selvilia\Charts\"))
         End If
 
         ' EMF keeps the chart as vectors, so scaling it into destRect stays sharp. The path
         ' differs in case from the one read back, which Windows treats as the same file. image3
         ' must be disposed before the next print overwrites this file.
-        Chart1.SaveImage("C:\selvilia\charts\Chart1.Emf", System.Drawing.Imaging.ImageFormat.Emf)
-        Dim image3 As Image = System.Drawing.Image.FromFile("C:\Selvilia\Charts\Chart1.Emf")
+        Chart1.SaveImage(LocalPath("C:\selvilia\charts\Chart1.Emf"), System.Drawing.Imaging.ImageFormat.Emf)
+        Dim image3 As Image = System.Drawing.Image.FromFile(LocalPath("C:\Selvilia\Charts\Chart1.Emf"))
 
-        Chart2.SaveImage("C:\selvilia\charts\Chart2.Emf", System.Drawing.Imaging.ImageFormat.Emf)
-        Dim image4 As Image = System.Drawing.Image.FromFile("C:\Selvilia\Charts\Chart2.Emf")
+        Chart2.SaveImage(LocalPath("C:\selvilia\charts\Chart2.Emf"), System.Drawing.Imaging.ImageFormat.Emf)
+        Dim image4 As Image = System.Drawing.Image.FromFile(LocalPath("C:\Selvilia\Charts\Chart2.Emf"))
 
 
         ' With Chart2 data, Chart1 gets the upper 400 units and Chart2 the 200 below it. Without
