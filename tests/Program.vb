@@ -41,4 +41,44 @@ Public Module Program
         target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing,
                                    {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
+
+    ''' <summary>
+    ''' Points the CAN stand-in at frames that the test writes, one a line, and at a new file for
+    ''' the frames that the program sends, whose path it returns.
+    ''' </summary>
+    Public Function Bus(ParamArray frames As String()) As String
+        Dim rx = Path.Combine(Home, "rx.txt")
+        Dim tx = Path.Combine(Home, "tx.txt")
+        IO.File.WriteAllLines(rx, frames)
+        IO.File.WriteAllText(tx, "")
+        Environment.SetEnvironmentVariable("PCAN_RX", rx)
+        Environment.SetEnvironmentVariable("PCAN_TX", tx)
+        Return tx
+    End Function
+
+    ''' <summary>One tick of a timer, as Windows Forms gives it.</summary>
+    Public Sub Tick(timer As Timer)
+        Raise(timer, "OnTick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Writes a datafile at the given place in the data root: the shipped LastTest with a run's
+    ''' #DATAS rows. Hub rpm goes from 250 to 1500; the power is -2 at first (the losses), then 0,
+    ''' then a hump that peaks at 950 hub rpm, 3800 engine rpm at the ratio of 4. Each row's tag
+    ''' holds 70 fields, with 1013 mbar and 20 °C in fields 12 and 13.
+    ''' </summary>
+    Public Function WriteDatafile(relativePath As String, Optional scale As Double = 100) As String
+        Dim rows As New Text.StringBuilder()
+        For x = 250 To 1500 Step 5
+            Dim y = If(x < 310, -2.0, If(x < 400, 0.0, scale * Math.Sin(Math.PI * (x - 400) / 1100)))
+            Dim tag = Enumerable.Repeat("0", 70).ToArray()
+            tag(12) = "1013" : tag(13) = "20"
+            rows.Append(x & ";" & y & ";" & String.Join(";", tag) & vbCrLf)
+        Next
+        Dim shipped = IO.File.ReadAllText(Path.Combine(Root, "UnnammedTests", "LastTest.SelviliaDatafile"))
+        Dim target = Path.Combine(Root, relativePath)
+        Directory.CreateDirectory(Path.GetDirectoryName(target))
+        IO.File.WriteAllText(target, shipped.Replace("#DATAS" & vbCrLf, "#DATAS" & vbCrLf & rows.ToString()))
+        Return target
+    End Function
 End Module

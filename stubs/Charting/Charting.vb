@@ -125,9 +125,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             PixelEnd = [end]
         End Sub
 
-        ''' <summary>The distance between grid lines: Interval, or a round fifth of the range.</summary>
+        ''' <summary>
+        ''' The distance between grid lines: Interval, or a round fifth of the range when there is none
+        ''' or it would crowd the axis with more than 50 lines.
+        ''' </summary>
         Friend Function StepValue() As Double
-            If Interval > 0 Then Return Interval
+            If Interval > 0 AndAlso (ViewMax - ViewMin) / Interval <= 50 Then Return Interval
             Dim rough = (ViewMax - ViewMin) / 5
             Dim power = Math.Pow(10, Math.Floor(Math.Log10(rough)))
             For Each factor In {1, 2, 5, 10}
