@@ -12,6 +12,9 @@ Public Module Program
 
     ''' <summary>Lays out a fresh data root from the shipped one.</summary>
     Public Sub NewDataRoot()
+        ' A new run of the program: no frames, and the adapter released.
+        Environment.SetEnvironmentVariable("PCAN_RX", Nothing)
+        Peak.Can.Basic.PCANBasic.Uninitialize(81)
         If Directory.Exists(Root) Then Directory.Delete(Root, True)
         Dim shipped = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../data/Selvilia"))
         For Each file In Directory.GetFiles(shipped, "*", SearchOption.AllDirectories)
