@@ -27,28 +27,28 @@ Partial Public Class Main
     ''' These handlers open pages by fixed tab index. Reordering or inserting tabs in TabControl1
     ''' silently changes which page each menu opens. Tab 7 is opened both here and when a run stops.
     ''' </summary>
-    Private Sub TestDetailsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TestDetailsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestDetailsToolStripMenuItem.Click
         TabControl1.SelectedIndex = 1
     End Sub
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles RealTimeToolStripMenuItem.Click
         TabControl1.SelectedIndex = 2
     End Sub
-    Private Sub GraphsToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub GraphsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles GraphsToolStripMenuItem1.Click
         TabControl1.SelectedIndex = 3
     End Sub
-    Private Sub GeneralToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GeneralToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GeneralToolStripMenuItem.Click
         TabControl1.SelectedIndex = 8
     End Sub
-    Private Sub LoadcellsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadcellsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadcellsToolStripMenuItem.Click
         TabControl1.SelectedIndex = 9
     End Sub
-    Private Sub AnalogsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AnalogsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AnalogsToolStripMenuItem.Click
         TabControl1.SelectedIndex = 10
     End Sub
-    Private Sub CANOBDToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CANOBDToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CANOBDToolStripMenuItem.Click
         TabControl1.SelectedIndex = 13
     End Sub
-    Private Sub MathChannelsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MathChannelsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MathChannelsToolStripMenuItem.Click
         TabControl1.SelectedIndex = 14
     End Sub
     Private Sub ToolStripMenuItem300_Click(sender As Object, e As EventArgs)
@@ -61,7 +61,7 @@ Partial Public Class Main
     ''' Besides opening tab 15, visiting this page enables the six feature menus below. Nothing in
     ''' this file turns them off again.
     ''' </summary>
-    Private Sub DebugToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DebugToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DebugToolStripMenuItem.Click
         TabControl1.SelectedIndex = 15
         EasyTuneToolStripMenuItem.Enabled = True
         AnalogsToolStripMenuItem.Enabled = True
@@ -70,19 +70,19 @@ Partial Public Class Main
         MathChannelsToolStripMenuItem.Enabled = True
         CANOBDToolStripMenuItem.Enabled = True
     End Sub
-    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Close()
     End Sub
-    Private Sub ToolStripMenuItem400_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem400_Click(sender As Object, e As EventArgs) Handles RPMBrakeToolStripMenuItem.Click
         TabControl1.SelectedIndex = 5
     End Sub
-    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles EasyTuneToolStripMenuItem.Click
         TabControl1.SelectedIndex = 6
     End Sub
     Private Sub SelviliaMonitorToolStripMenuItem_Click(sender As Object, e As EventArgs)
         TabControl1.SelectedIndex = 0
     End Sub
-    Private Sub EndOfTestCommentsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EndOfTestCommentsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EndOfTestCommentsToolStripMenuItem.Click
         ' Ongoing is cleared here without changing the button caption. The next F8 press still
         ' follows the caption, not this flag.
         Ongoing = False
@@ -94,24 +94,24 @@ Partial Public Class Main
             MsgBox("The ratio has been modified since the test was done." & vbCr & "If you save now, you might save corrupted datas." & vbCr & "Don't do it, unless you know exactly what you are doing.")
         End If
     End Sub
-    Private Sub AllLiveDataToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AllLiveDataToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AllLiveDataToolStripMenuItem.Click
         TabControl1.SelectedIndex = 16
     End Sub
-    Private Sub EngineAnalyzeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EngineAnalyzeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EngineAnalyzeToolStripMenuItem.Click
         TabControl1.SelectedIndex = 17
     End Sub
     ''' <summary>
     ''' Reuses the ratio button's handler so the validation lives in one place. PerformClick raises
     ''' Click only when the button is visible and enabled.
     ''' </summary>
-    Private Sub ValidateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ValidateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ValidateToolStripMenuItem.Click
         ButtonRatio.PerformClick()
     End Sub
 
     ''' <summary>
     ''' Toggles between starting and stopping a run, as the captions tell the user to press F8.
     ''' </summary>
-    Private Sub ToolStripMenuItem5_Click_1(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem5_Click_1(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
         ' The run state lives only in the button caption. The two Case strings must match the
         ' captions set below character for character. If either caption is edited in one place
         ' only, F8 presses stop toggling. Any other caption makes the press do nothing.
@@ -201,7 +201,7 @@ Partial Public Class Main
     ''' groups (35 to 99, 55 to 70, 72 to 87). When adding a channel, extend every group by name in
     ''' the same Analog-then-Math order.
     ''' </summary>
-    Private Sub ToolStripMenuItem38_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem38_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem38.Click
         ToolStripMenuItem156.Text = TextBoxAnalogName1.Text & " (" & "Analog 1" & ")"
         ToolStripMenuItem157.Text = TextBoxAnalogName2.Text & " (" & "Analog 2" & ")"
         ToolStripMenuItem158.Text = TextBoxAnalogName3.Text & " (" & "Analog 3" & ")"
@@ -268,7 +268,7 @@ Partial Public Class Main
     ''' The page switches to tab 0 before the dialog opens, whatever the outcome. BootPage is shown
     ''' only when the modal SecureBoot dialog returns OK. Show is modeless and returns right away.
     ''' </summary>
-    Private Sub BootloaderToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub BootloaderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BootloaderToolStripMenuItem.Click
         Me.TabControl1.SelectedIndex = 0
         ' A new dialog instance is created on each click, so no state carries over between
         ' attempts.
