@@ -84,4 +84,33 @@ Public Module Program
         IO.File.WriteAllText(target, shipped.Replace("#DATAS" & vbCrLf, "#DATAS" & vbCrLf & rows.ToString()))
         Return target
     End Function
+
+    ''' <summary>
+    ''' Answers the next modal window that shows while the test waits on it: once a form that
+    ''' the test picks is open, the action runs on it from the window's own message loop.
+    ''' </summary>
+    Public Sub WhenShown(pick As Func(Of Form, Boolean), action As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso pick(f))
+                                   If shown Is Nothing Then Return
+                                   timer.Stop()
+                                   action(shown)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Every control inside a control, at any depth.</summary>
+    Public Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Answers the next file dialog with a file name, as a person types it and opens it.</summary>
+    Public Sub ChooseFile(fileName As String)
+        WhenShown(Function(f) AllControls(f).OfType(Of Button)().Any(Function(b) b.Text = "Open" OrElse b.Text = "Save"),
+                  Sub(f)
+                      AllControls(f).OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                      AllControls(f).OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                  End Sub)
+    End Sub
 End Module
