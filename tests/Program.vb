@@ -9,6 +9,7 @@ Public Module Program
 
     Public ReadOnly Home As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile)
     Public ReadOnly Root As String = Path.Combine(Home, "Selvilia")
+    Private ReadOnly Shipped As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../data/Selvilia"))
 
     ''' <summary>Lays out a fresh data root from the shipped one.</summary>
     Public Sub NewDataRoot()
@@ -16,9 +17,8 @@ Public Module Program
         Environment.SetEnvironmentVariable("PCAN_RX", Nothing)
         Peak.Can.Basic.PCANBasic.Uninitialize(81)
         If Directory.Exists(Root) Then Directory.Delete(Root, True)
-        Dim shipped = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../data/Selvilia"))
-        For Each file In Directory.GetFiles(shipped, "*", SearchOption.AllDirectories)
-            Dim target = Path.Combine(Root, file.Substring(shipped.Length + 1))
+        For Each file In Directory.GetFiles(Shipped, "*", SearchOption.AllDirectories)
+            Dim target = Path.Combine(Root, file.Substring(Shipped.Length + 1))
             Directory.CreateDirectory(Path.GetDirectoryName(target))
             IO.File.Copy(file, target)
         Next
@@ -78,10 +78,10 @@ Public Module Program
             tag(12) = "1013" : tag(13) = "20"
             rows.Append(x & ";" & y & ";" & String.Join(";", tag) & vbCrLf)
         Next
-        Dim shipped = IO.File.ReadAllText(Path.Combine(Root, "UnnammedTests", "LastTest.SelviliaDatafile"))
+        Dim lastTest = IO.File.ReadAllText(Path.Combine(Shipped, "UnnammedTests", "LastTest.SelviliaDatafile"))
         Dim target = Path.Combine(Root, relativePath)
         Directory.CreateDirectory(Path.GetDirectoryName(target))
-        IO.File.WriteAllText(target, shipped.Replace("#DATAS" & vbCrLf, "#DATAS" & vbCrLf & rows.ToString()))
+        IO.File.WriteAllText(target, lastTest.Replace("#DATAS" & vbCrLf, "#DATAS" & vbCrLf & rows.ToString()))
         Return target
     End Function
 

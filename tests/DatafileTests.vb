@@ -1,0 +1,140 @@
+Imports System.Drawing.Printing
+
+Public Class DatafileTests
+
+    ''' <summary>Answers the next message box, and returns a function that tells whether one showed.</summary>
+    Private Shared Function DismissMessageBox() As Func(Of Boolean)
+        Dim shown = False
+        WhenShown(Function(f) f.GetType().Name.Contains("MessageBox"), Sub(f)
+                                                                         shown = True
+                                                                         f.Close()
+                                                                     End Sub)
+        Return Function() shown
+    End Function
+
+    <Fact>
+    Public Sub NewFoldersAreMadeListedAndNotMadeTwice()
+        NewDataRoot()
+        Dim form = StartMain()
+        Try
+            form.ComboBoxMake.Text = "Alpine"
+            Raise(form.ButtonNewMake, "OnClick", EventArgs.Empty)
+            form.ComboBoxModel.Text = "A110"
+            Raise(form.ButtonNewModel, "OnClick", EventArgs.Empty)
+            form.ComboBoxName.Text = "Jean"
+            Raise(form.ButtonNewName, "OnClick", EventArgs.Empty)
+            form.ComboBoxSession.Text = "Track day"
+            Raise(form.ButtonNewSession, "OnClick", EventArgs.Empty)
+            Assert.True(Directory.Exists(Path.Combine(Root, "Datafiles", "Alpine", "A110", "Jean", "Track day")))
+
+            Dim shown = DismissMessageBox()
+            Raise(form.ButtonNewSession, "OnClick", EventArgs.Empty)
+            Assert.True(shown())
+            Assert.Equal(1, form.ComboBoxSession.Items.Count)
+
+            ' Choosing a make lists its models, and so on down to the sessions.
+            form.ComboBoxMake.SelectedIndex = -1
+            form.ComboBoxMake.SelectedItem = "Alpine"
+            Assert.Equal({"A110"}, form.ComboBoxModel.Items.Cast(Of String)().ToArray())
+            form.ComboBoxModel.SelectedItem = "A110"
+            form.ComboBoxName.SelectedItem = "Jean"
+            Assert.Equal({"Track day"}, form.ComboBoxSession.Items.Cast(Of String)().ToArray())
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SavedDatafileOpensAgainWithTheSameValues()
+        NewDataRoot()
+        WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
+        Directory.CreateDirectory(Path.Combine(Root, "Datafiles", "Alpine", "A110", "Jean", "S1"))
+        Dim form = StartMain()
+        Dim saved As String
+        Try
+            form.ComboBoxMake.SelectedItem = "Alpine"
+            form.ComboBoxModel.SelectedItem = "A110"
+            form.ComboBoxName.SelectedItem = "Jean"
+            form.ComboBoxSession.SelectedItem = "S1"
+            form.TextBoxCompany.Text = "Hub Works"
+            form.TextBoxAnalogName1.Text = "Oil temp"
+            form.RichTextBoxNotes.Text = "Second pull"
+            form.TabControl1.SelectedIndex = 7
+            Raise(form.TabEndOfTest, "OnEnter", EventArgs.Empty)
+            Assert.StartsWith("c:\Selvilia\Datafiles\Alpine\A110\Jean\S1\", form.RichTextBoxNameFile.Text)
+            ' Saving stays behind the licence: the test enables the button itself.
+            Assert.False(form.ButtonSaveDatafile.Enabled)
+            form.ButtonSaveDatafile.Enabled = True
+            Raise(form.ButtonSaveDatafile, "OnClick", EventArgs.Empty)
+            saved = Directory.GetFiles(Path.Combine(Root, "Datafiles", "Alpine", "A110", "Jean", "S1")).Single()
+        Finally
+            form.Close()
+        End Try
+
+        Dim again = StartMain()
+        Try
+            Assert.NotEqual("Hub Works", again.TextBoxCompany.Text)
+            ChooseFile(saved)
+            again.DataFile1ToolStripMenuItem.PerformClick()
+            Assert.Equal("Hub Works", again.TextBoxCompany.Text)
+            Assert.Equal("Oil temp", again.TextBoxAnalogName1.Text)
+            Assert.Equal("Second pull", again.RichTextBoxNotes.Text.TrimEnd())
+            Assert.Equal(251, again.Chart1.Series(0).Points.Count)
+            Assert.Equal(950.0, again.Chart1.Series(0).Points(140).XValue)
+        Finally
+            again.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Datafile2IsComparedOnTheGraphPageAndCleared()
+        NewDataRoot()
+        WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
+        Dim second = WriteDatafile("Datafiles/Alpine/run2.SelviliaDatafile", 80)
+        Dim form = StartMain()
+        Try
+            ChooseFile(second)
+            form.Datafile2ToolStripMenuItem.PerformClick()
+            Assert.Equal(3, form.TabControl1.SelectedIndex)
+            Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
+            Assert.Equal(251, form.Chart1.Series(4).Points.Count)
+            Dim peak1 = form.Chart1.Series(1).Points.Max(Function(p) p.YValues(0))
+            Dim peak2 = form.Chart1.Series(5).Points.Max(Function(p) p.YValues(0))
+            Assert.InRange(peak2, peak1 * 0.75, peak1 * 0.85)
+            Assert.Matches("^\d+ HP @ \d+ RPM", form.LabelP2.Text)
+
+            form.Datafile2ToolStripMenuItem1.PerformClick()
+            Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
+            Assert.Equal(0, form.Chart1.Series(4).Points.Count)
+            Assert.Equal(0, form.Chart1.Series(5).Points.Count)
+            Assert.True(form.Chart1.Series(1).Points.Count > 0)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DynoSheetPrintsLogosDetailsAndBothCharts()
+        NewDataRoot()
+        WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
+        Dim form = StartMain()
+        Try
+            Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
+            ' The page is drawn as a landscape sheet, in hundredths of an inch, into a bitmap.
+            Using sheet As New Bitmap(1100, 850), g = Graphics.FromImage(sheet)
+                g.Clear(Color.White)
+                Dim bounds As New Rectangle(0, 0, 1100, 850)
+                Raise(form.PrintDocument1, "OnPrintPage", New PrintPageEventArgs(g, bounds, bounds, Nothing))
+                Assert.True(IO.File.Exists(Path.Combine(Root, "Charts", "Chart1.Emf")))
+                Assert.True(IO.File.Exists(Path.Combine(Root, "Charts", "Chart2.Emf")))
+                ' The charts' dark plots fill much of the sheet's lower part; the header is light.
+                Dim dark = Function(top As Integer, bottom As Integer) Enumerable.Range(0, 110).Sum(
+                    Function(i) Enumerable.Range(top \ 10, (bottom - top) \ 10).Count(Function(j) sheet.GetPixel(i * 10, j * 10).GetBrightness() < 0.3))
+                Assert.True(dark(300, 850) > 1000, dark(300, 850).ToString())
+                Assert.True(dark(0, 100) < 100, dark(0, 100).ToString())
+            End Using
+        Finally
+            form.Close()
+        End Try
+    End Sub
+End Class
