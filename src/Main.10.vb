@@ -52,7 +52,7 @@ Partial Public Class Main
             Case "Lambda 10" : Return CcDbl(CStr(Lambda10))
             Case "Lambda 11" : Return CcDbl(CStr(Lambda11))
             Case "Lambda 12" : Return CcDbl(CStr(Lambda12))
-            Case "Weather Correction Factor" : Return CcDbl(CStr(DINValue))
+            Case "Weather Correction Factor", "Din Weather Factor" : Return CcDbl(CStr(DINValue))
             Case "Baro Temperature" : Return CcDbl(CStr(AirTemp))
             Case "Baro Pressure" : Return CcDbl(CStr(BaroPress))
             ' User-named math and analog channels are matched on the text box contents at call

@@ -224,22 +224,24 @@ Partial Public Class Main
         If Registry.CurrentUser.GetValue("SOFTWARE\Selvilia", "WeatherTempCorrectionFactor", RegistryValueOptions.None) IsNot Nothing Then
             Dim RegKey As RegistryKey
             RegKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
-            ' Every value falls back to the default given here when absent from the key.
-            TempCorrNumericUpDown1.Value = RegKey.GetValue("WeatherTempCorrectionFactor", 0.0)
-            BarocorrNumericUpDown1.Value = RegKey.GetValue("BaroPressureCorrectionFactor", 0.0)
-            AnalogVoltCorrNumericUpDown1.Value = RegKey.GetValue("AnalogVoltageCorrection", 0.0)
-            FrictioncoeffNumericUpDown1.Value = RegKey.GetValue("FrictioncoeffCorrection", 0.0)
-            ComboBoxAnalog1CalibSel.SelectedItem = RegKey.GetValue("Analog1CalibrationSelection", "Manual 2 point calibration")
-            ComboBoxAnalog2CalibSel.SelectedItem = RegKey.GetValue("Analog2CalibrationSelection", "Manual 2 point calibration")
-            ComboBoxAnalog3CalibSel.SelectedItem = RegKey.GetValue("Analog3CalibrationSelection", "Manual 2 point calibration")
-            ComboBoxAnalog4CalibSel.SelectedItem = RegKey.GetValue("Analog4CalibrationSelection", "Manual 2 point calibration")
-            ComboBoxLossMode.SelectedItem = RegKey.GetValue("LossMode", "Basic")
-            CheckBoxCANPlex.Checked = RegKey.GetValue("CheckBoxCANPlex", "False")
-            NumericUpDownCANPlexBaseID.Value = RegKey.GetValue("NumericUpDownCANPlexBaseID", 1680)
-            ComboBoxExternalRPMSource.SelectedItem = RegKey.GetValue("ExternalRPMSource", "None")
-            ComboBoxExternalRPMMathSel.SelectedItem = RegKey.GetValue("ExternalRPMMathSel", "No Math Enabled")
-            NumericUpDownExternalRPMMathVal.Value = RegKey.GetValue("ExternalRPMMathVal", 1)
-            ComboBoxStandardSel.SelectedItem = RegKey.GetValue("ComboBoxStandardSel", "DIN 70020")
+            ' Every value falls back to the default given here when absent from the key. Each is read
+            ' through a handle of its own: under Mono, the change handlers closing theirs would leave
+            ' RegKey reading only the defaults.
+            TempCorrNumericUpDown1.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "WeatherTempCorrectionFactor", 0.0)
+            BarocorrNumericUpDown1.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "BaroPressureCorrectionFactor", 0.0)
+            AnalogVoltCorrNumericUpDown1.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "AnalogVoltageCorrection", 0.0)
+            FrictioncoeffNumericUpDown1.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "FrictioncoeffCorrection", 0.0)
+            ComboBoxAnalog1CalibSel.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "Analog1CalibrationSelection", "Manual 2 point calibration")
+            ComboBoxAnalog2CalibSel.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "Analog2CalibrationSelection", "Manual 2 point calibration")
+            ComboBoxAnalog3CalibSel.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "Analog3CalibrationSelection", "Manual 2 point calibration")
+            ComboBoxAnalog4CalibSel.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "Analog4CalibrationSelection", "Manual 2 point calibration")
+            ComboBoxLossMode.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "LossMode", "Basic")
+            CheckBoxCANPlex.Checked = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "CheckBoxCANPlex", "False")
+            NumericUpDownCANPlexBaseID.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "NumericUpDownCANPlexBaseID", 1680)
+            ComboBoxExternalRPMSource.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "ExternalRPMSource", "None")
+            ComboBoxExternalRPMMathSel.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "ExternalRPMMathSel", "No Math Enabled")
+            NumericUpDownExternalRPMMathVal.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "ExternalRPMMathVal", 1)
+            ComboBoxStandardSel.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "ComboBoxStandardSel", "DIN 70020")
             RegKey.Close()
         End If
 

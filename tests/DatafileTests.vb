@@ -2,16 +2,6 @@ Imports System.Drawing.Printing
 
 Public Class DatafileTests
 
-    ''' <summary>Answers the next message box, and returns a function that tells whether one showed.</summary>
-    Private Shared Function DismissMessageBox() As Func(Of Boolean)
-        Dim shown = False
-        WhenShown(Function(f) f.GetType().Name.Contains("MessageBox"), Sub(f)
-                                                                         shown = True
-                                                                         f.Close()
-                                                                     End Sub)
-        Return Function() shown
-    End Function
-
     <Fact>
     Public Sub NewFoldersAreMadeListedAndNotMadeTwice()
         NewDataRoot()
@@ -27,9 +17,9 @@ Public Class DatafileTests
             Raise(form.ButtonNewSession, "OnClick", EventArgs.Empty)
             Assert.True(Directory.Exists(Path.Combine(Root, "Datafiles", "Alpine", "A110", "Jean", "Track day")))
 
-            Dim shown = DismissMessageBox()
+            Dim message = DismissMessageBox()
             Raise(form.ButtonNewSession, "OnClick", EventArgs.Empty)
-            Assert.True(shown())
+            Assert.Contains("Already exists.", message())
             Assert.Equal(1, form.ComboBoxSession.Items.Count)
 
             ' Choosing a make lists its models, and so on down to the sessions.

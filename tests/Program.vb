@@ -113,4 +113,19 @@ Public Module Program
                       AllControls(f).OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                   End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Answers the next message box; the function returned gives its text once it has shown,
+    ''' and Nothing before.
+    ''' </summary>
+    Public Function DismissMessageBox() As Func(Of String)
+        Dim text As String = Nothing
+        WhenShown(Function(f) f.GetType().Name.Contains("MessageBox"),
+                  Sub(f)
+                      text = String.Join(" ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).
+                          Where(Function(field) field.FieldType Is GetType(String)).Select(Function(field) field.GetValue(f)))
+                      f.Close()
+                  End Sub)
+        Return Function() text
+    End Function
 End Module
