@@ -1,14 +1,5 @@
 Public Class ChartTests
 
-    Private Shared Function GraphPage() As Main
-        NewDataRoot()
-        WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
-        Dim form = StartMain()
-        form.TabControl1.SelectedIndex = 3
-        Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
-        Return form
-    End Function
-
     <Fact>
     Public Sub GraphPageDrawsTheCorrectedRunAndItsPeaks()
         Dim form = GraphPage()
@@ -23,7 +14,8 @@ Public Class ChartTests
             Dim label = Text.RegularExpressions.Regex.Match(form.LabelP1.Text, "^(\d+) HP @ (\d+) RPM $")
             Assert.True(label.Success, form.LabelP1.Text)
             Assert.InRange(CDbl(label.Groups(1).Value), peak.YValues(0) - 1, peak.YValues(0) + 1)
-            Assert.InRange(CDbl(label.Groups(2).Value), 3600, 4000)
+            ' The label keeps an rpm where the power first reaches its whole-number peak.
+            Assert.InRange(CDbl(label.Groups(2).Value), 3400, 4000)
             Assert.Matches("^\d+ NM @ \d+ RPM$", form.LabelT1.Text)
         Finally
             form.Close()

@@ -105,11 +105,8 @@ Public Class DatafileTests
 
     <Fact>
     Public Sub DynoSheetPrintsLogosDetailsAndBothCharts()
-        NewDataRoot()
-        WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
-        Dim form = StartMain()
+        Dim form = GraphPage()
         Try
-            Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
             ' The page is drawn as a landscape sheet, in hundredths of an inch, into a bitmap.
             Using sheet As New Bitmap(1100, 850), g = Graphics.FromImage(sheet)
                 g.Clear(Color.White)

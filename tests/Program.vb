@@ -128,4 +128,14 @@ Public Module Program
                   End Sub)
         Return Function() text
     End Function
+
+    ''' <summary>Starts with a run as LastTest and enters the Graph page, which draws it.</summary>
+    Public Function GraphPage() As Main
+        NewDataRoot()
+        WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
+        Dim form = StartMain()
+        form.TabControl1.SelectedIndex = 3
+        Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
+        Return form
+    End Function
 End Module

@@ -27,11 +27,13 @@ Public Class SettingsTests
             Assert.Equal(1700D, again.NumericUpDownCANPlexBaseID.Value)
             Assert.Equal("EWG 80/1269 - Turbo charged", again.ComboBoxStandardSel.SelectedItem)
         Finally
-            ' The other tests run with the default settings.
-            again.ComboBoxLossMode.SelectedItem = "Basic"
-            again.NumericUpDownCANPlexBaseID.Value = 1680
-            again.ComboBoxStandardSel.SelectedItem = "DIN 70020"
             again.Close()
+            ' The other tests run with the default settings.
+            Using defaults = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
+                defaults.SetValue("LossMode", "Basic")
+                defaults.SetValue("NumericUpDownCANPlexBaseID", 1680)
+                defaults.SetValue("ComboBoxStandardSel", "DIN 70020")
+            End Using
         End Try
     End Sub
 
@@ -110,11 +112,8 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub AverageTorqueBetweenTwoSpeedsAndOutsideTheRun()
-        NewDataRoot()
-        WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
-        Dim form = StartMain()
+        Dim form = GraphPage()
         Try
-            Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
             form.NumericUpDownAnalyzeRPM1.Value = 2000
             form.NumericUpDownAnalyzeRPM2.Value = 3000
             Raise(form.Button1, "OnClick", EventArgs.Empty)
