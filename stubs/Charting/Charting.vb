@@ -232,23 +232,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Points As New DataPointCollection
     End Class
 
-    ''' <summary>A collection whose items can also be found by Name, as the chart's are.</summary>
-    Public Class NamedCollection(Of T)
-        Inherits Collection(Of T)
-
-        Private ReadOnly nameOfItem As Func(Of T, String)
-
-        Friend Sub New(nameOfItem As Func(Of T, String))
-            Me.nameOfItem = nameOfItem
-        End Sub
-
-        Default Public Overloads ReadOnly Property Item(name As String) As T
-            Get
-                Return Me.FirstOrDefault(Function(i) nameOfItem(i) = name)
-            End Get
-        End Property
-    End Class
-
     Public Class VerticalLineAnnotation
         Public Property AxisX As Axis
         Public Property IsInfinitive As Boolean
@@ -268,9 +251,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Inherits Control
         Implements ISupportInitialize
 
-        Public ReadOnly Property Series As New NamedCollection(Of Series)(Function(s) s.Name)
-        Public ReadOnly Property ChartAreas As New NamedCollection(Of ChartArea)(Function(a) a.Name)
-        Public ReadOnly Property Legends As New NamedCollection(Of Legend)(Function(l) l.Name)
+        Public ReadOnly Property Series As New Collection(Of Series)
+        Public ReadOnly Property ChartAreas As New Collection(Of ChartArea)
+        Public ReadOnly Property Legends As New Collection(Of Legend)
         Public ReadOnly Property Annotations As New Collection(Of VerticalLineAnnotation)
         Public Property BackSecondaryColor As Color = Color.Empty
         Public Property BackGradientStyle As GradientStyle = GradientStyle.None
