@@ -1,8 +1,8 @@
 Public Class CanTests
 
     ' Keep-alives 10 ms apart, the versions, then hubs at 100.0 rpm, each load cell at raw 723
-    ' (250 Nm by the shipped calibration), brake duty 12.5 %, brake temperature 81.5 °C and the
-    ' weather: 23 °C, 1013 mbar, 45 %.
+    ' (250 Nm by the shipped calibration), brake duty 12.5 %, brake temperature 81.5 °C, analog 1
+    ' at 2.5 V and the weather: 23 °C, 1013 mbar, 45 %.
     Private Shared ReadOnly LiveFrames As String() = {
         "741 00 65 00 CD 00 00 00 00",
         "6FE 00 06 68 A0 00 06 68 A0",
@@ -15,6 +15,7 @@ Public Class CanTests
         "700 03 E8 03 E8 03 E8 03 E8",
         "702 04 E2 04 E2 04 E2 04 E2",
         "703 03 2F 03 2F 03 2F 03 2F",
+        "714 09 C4 00 00 00 00 00 00",
         "701 02 D3 02 D3 02 D3 02 D3",
         "701 02 D3 02 D3 02 D3 02 D3",
         "701 02 D3 02 D3 02 D3 02 D3"}
@@ -68,8 +69,13 @@ Public Class CanTests
     Public Sub LiveDataFromTheFramesShowsOnTheRealTimePage()
         Dim form = Connected(LiveFrames)
         Try
+            ' Analog 1 calibrated as 0 V for 0 and 5 V for 100.
+            form.TextBoxAnalog1V2.Text = "5"
+            form.TextBoxAnalog1C2.Text = "100"
             Tick(form.readTimer)
             Tick(form.readTimer)
+            Assert.Equal("Analog 1: 2.5 V", form.LabelAnalog1.Text)
+            Assert.Equal("Converted Value = 50", form.Analog1ConvLabel.Text)
             Assert.Equal("Real Time RPM Value = 100 rpm", form.LabelRPM2R.Text)
             ' Engine rpm is hub rpm times the ratio of 4.
             Assert.Equal("400", form.LabelRPMRealTime.Text)
