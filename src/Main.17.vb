@@ -222,11 +222,9 @@ Partial Public Class Main
         ' Creates the settings key on first run so the reads below have a key to open.
         If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
         If Registry.CurrentUser.GetValue("SOFTWARE\Selvilia", "WeatherTempCorrectionFactor", RegistryValueOptions.None) IsNot Nothing Then
-            Dim RegKey As RegistryKey
-            RegKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             ' Every value falls back to the default given here when absent from the key. Each is read
             ' through a handle of its own: under Mono, the change handlers closing theirs would leave
-            ' RegKey reading only the defaults.
+            ' a shared handle reading only the defaults.
             TempCorrNumericUpDown1.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "WeatherTempCorrectionFactor", 0.0)
             BarocorrNumericUpDown1.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "BaroPressureCorrectionFactor", 0.0)
             AnalogVoltCorrNumericUpDown1.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "AnalogVoltageCorrection", 0.0)
@@ -242,7 +240,6 @@ Partial Public Class Main
             ComboBoxExternalRPMMathSel.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "ExternalRPMMathSel", "No Math Enabled")
             NumericUpDownExternalRPMMathVal.Value = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "ExternalRPMMathVal", 1)
             ComboBoxStandardSel.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\SOFTWARE\Selvilia", "ComboBoxStandardSel", "DIN 70020")
-            RegKey.Close()
         End If
 
         LabelP1.Text = ""
