@@ -51,10 +51,10 @@ Partial Public Class Main
     Private Sub MathChannelsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MathChannelsToolStripMenuItem.Click
         TabControl1.SelectedIndex = 14
     End Sub
-    Private Sub ToolStripMenuItem300_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem300_Click(sender As Object, e As EventArgs) Handles MixtureToolStripMenuItem.Click
         TabControl1.SelectedIndex = 11
     End Sub
-    Private Sub ToolStripMenuItem200_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem200_Click(sender As Object, e As EventArgs) Handles EGTToolStripMenuItem.Click
         TabControl1.SelectedIndex = 12
     End Sub
     ''' <summary>
@@ -79,7 +79,7 @@ Partial Public Class Main
     Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles EasyTuneToolStripMenuItem.Click
         TabControl1.SelectedIndex = 6
     End Sub
-    Private Sub SelviliaMonitorToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SelviliaMonitorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelviliaMonitorToolStripMenuItem.Click
         TabControl1.SelectedIndex = 0
     End Sub
     Private Sub EndOfTestCommentsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EndOfTestCommentsToolStripMenuItem.Click
@@ -161,7 +161,7 @@ Partial Public Class Main
     ''' in TextBoxAnalogName1 becomes "Oil temp (Analog 1)". An empty name leaves " (Analog 1)".
     ''' There are three groups of ten, each ordered Analog 1 to 4 and then Math 1 to 6.
     ''' </summary>
-    Private Sub ToolStripMenuItem36_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem36_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem36.Click
         ToolStripMenuItem43.Text = TextBoxAnalogName1.Text & " (" & "Analog 1" & ")"
         ToolStripMenuItem44.Text = TextBoxAnalogName2.Text & " (" & "Analog 2" & ")"
         ToolStripMenuItem45.Text = TextBoxAnalogName3.Text & " (" & "Analog 3" & ")"

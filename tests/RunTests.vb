@@ -94,6 +94,21 @@ Public Class RunTests
         form.DebugToolStripMenuItem.PerformClick()
         Assert.Equal(15, form.TabControl1.SelectedIndex)
         Assert.True(form.MathChannelsToolStripMenuItem.Enabled)
+
+        ' Hidden items: Mixture, EGT, the version item and Graphs settings.
+        Dim first = FirstGraph, second = SecondGraph
+        Raise(form.MixtureToolStripMenuItem, "OnClick", EventArgs.Empty)
+        Assert.Equal(11, form.TabControl1.SelectedIndex)
+        Raise(form.EGTToolStripMenuItem, "OnClick", EventArgs.Empty)
+        Assert.Equal(12, form.TabControl1.SelectedIndex)
+        Raise(form.SelviliaMonitorToolStripMenuItem, "OnClick", EventArgs.Empty)
+        Assert.Equal(0, form.TabControl1.SelectedIndex)
+        Assert.Equal(first, FirstGraph)
+        Assert.Equal(second, SecondGraph)
+        form.TextBoxAnalogName1.Text = "Oil temp"
+        Raise(form.ToolStripMenuItem36, "OnClick", EventArgs.Empty)
+        Assert.Equal("Oil temp (Analog 1)", form.ToolStripMenuItem43.Text)
+
         form.ExitToolStripMenuItem.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
