@@ -12,8 +12,8 @@ Partial Public Class Main
 
         Dim SplitData() As String
         Dim NumberOfAverages As Integer
-        Dim PeakHP1 As Integer, PeakHP2 As Integer
-        Dim PeakTq2 As Integer
+        Dim PeakHP1 As Integer, PeakHP2 As Double
+        Dim PeakTq2 As Double
         Dim PeakHPx1 As Integer, PeakHPx2 As Integer
         Dim PeakTqx2 As Integer
         Dim MinimumAxisY As Double

@@ -14,9 +14,9 @@ Public Class ChartTests
             Dim label = Text.RegularExpressions.Regex.Match(form.LabelP1.Text, "^(\d+) HP @ (\d+) RPM $")
             Assert.True(label.Success, form.LabelP1.Text)
             Assert.InRange(CDbl(label.Groups(1).Value), peak.YValues(0) - 1, peak.YValues(0) + 1)
-            ' The label keeps an rpm where the power first reaches its whole-number peak.
-            Assert.InRange(CDbl(label.Groups(2).Value), 3400, 4000)
-            Assert.Matches("^\d+ NM @ \d+ RPM$", form.LabelT1.Text)
+            Assert.Equal(Int(peak.XValue).ToString(), label.Groups(2).Value)
+            Dim torque = form.Chart1.Series(2).Points.OrderByDescending(Function(p) p.YValues(0)).First()
+            Assert.Matches("^\d+ NM @ " & Int(torque.XValue) & " RPM$", form.LabelT1.Text)
         Finally
             form.Close()
         End Try
