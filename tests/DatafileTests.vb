@@ -39,9 +39,13 @@ Public Class DatafileTests
         NewDataRoot()
         WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
         Directory.CreateDirectory(Path.Combine(Root, "Datafiles", "Alpine", "A110", "Jean", "S1"))
+        ' A controller whose chip id (1000000) ends in 000, which the shipped licence file must not unlock.
+        Bus("740 00 00 00 00 00 0F 42 40")
         Dim form = StartMain()
         Dim saved As String
         Try
+            Tick(form.ConnectTimer)
+            Tick(form.readTimer)
             form.ComboBoxMake.SelectedItem = "Alpine"
             form.ComboBoxModel.SelectedItem = "A110"
             form.ComboBoxName.SelectedItem = "Jean"
