@@ -21,51 +21,53 @@ Public Class BootPage
     End Sub
 
     Private Sub SelectFirmwareToWriteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectFirmwareToWriteToolStripMenuItem.Click
+        If statusBoot = 3 Then Exit Sub
         Dim dlg As OpenFileDialog = New OpenFileDialog
         dlg.Filter = "Selvilia Firmware|*.HEX"
         dlg.Title = "Select a new firmware"
         If dlg.ShowDialog() = DialogResult.OK Then
-            Dim streamReader As StreamReader = New StreamReader(dlg.FileName)
-            If dlg.FileName.Length > 40 Then
-                TextBoxFirmware.Text = "  Firmware: ..." + dlg.FileName.Substring(dlg.FileName.Length - 40, 40)
-            Else
-                TextBoxFirmware.Text = "  Firmware: " + dlg.FileName
-            End If
-
-            Dim count As Integer
-            Dim cmdLine As String = ""
-            Dim adresse As Integer = 0
-
-            For count = 0 To 65535
-                ' Every cell starts as "255", the erased value. A data byte of FF in the file also
-                ' becomes "255", so it is skipped the same way.
-                programCode(count) = "255"  'empty flash
-            Next
-
-            ' This first line is read and never parsed.
-            cmdLine = streamReader.ReadLine()
-            While Not streamReader.EndOfStream
-                cmdLine = streamReader.ReadLine()
-                'Explode I8H file (standard format) to array
-                If cmdLine.Substring(7, 2) = "01" Or cmdLine.Substring(7, 2) = "02" Then
-                    Exit While
-                ElseIf cmdLine.Substring(7, 2) = "00" Then
-                    ' Characters 1-2 hold the byte count and 3-6 the 16-bit address. Data starts
-                    ' at character 9.
-                    Dim numOctets As Integer = Convert.ToInt32(cmdLine.Substring(1, 2), 16)
-                    adresse = Convert.ToInt32(cmdLine.Substring(3, 4), 16)
-                    For count = 1 To numOctets
-                        ' The Integer is stored as decimal text, for example 0xA5 as "165".
-                        ' writeFlash compares against "255" and converts back with Convert.ToByte.
-                        programCode(adresse) = Convert.ToInt32(cmdLine.Substring(7 + 2 * count, 2), 16)
-                        adresse += 1
-                    Next count
+            Using streamReader As StreamReader = New StreamReader(dlg.FileName)
+                If dlg.FileName.Length > 40 Then
+                    TextBoxFirmware.Text = "  Firmware: ..." + dlg.FileName.Substring(dlg.FileName.Length - 40, 40)
+                Else
+                    TextBoxFirmware.Text = "  Firmware: " + dlg.FileName
                 End If
-            End While
-            statusBoot = 1
-            updateStatus()
-            WriteFirmwareToolStripMenuItem.Enabled = True
-            streamReader.Close()
+
+                Dim count As Integer
+                Dim cmdLine As String = ""
+                Dim adresse As Integer = 0
+
+                For count = 0 To 65535
+                    ' Every cell starts as "255", the erased value. A data byte of FF in the file also
+                    ' becomes "255", so it is skipped the same way.
+                    programCode(count) = "255"  'empty flash
+                Next
+
+                ' This first line is read and never parsed.
+                cmdLine = streamReader.ReadLine()
+                While Not streamReader.EndOfStream
+                    cmdLine = streamReader.ReadLine()
+                    'Explode I8H file (standard format) to array
+                    If cmdLine.Substring(7, 2) = "01" Or cmdLine.Substring(7, 2) = "02" Then
+                        Exit While
+                    ElseIf cmdLine.Substring(7, 2) = "00" Then
+                        ' Characters 1-2 hold the byte count and 3-6 the 16-bit address. Data starts
+                        ' at character 9.
+                        Dim numOctets As Integer = Convert.ToInt32(cmdLine.Substring(1, 2), 16)
+                        adresse = Convert.ToInt32(cmdLine.Substring(3, 4), 16)
+                        For count = 1 To numOctets
+                            ' The Integer is stored as decimal text, for example 0xA5 as "165".
+                            ' writeFlash compares against "255" and converts back with Convert.ToByte.
+                            programCode(adresse) = Convert.ToInt32(cmdLine.Substring(7 + 2 * count, 2), 16)
+                            adresse += 1
+                        Next count
+                    End If
+                End While
+                statusBoot = 1
+                updateStatus()
+                WriteFirmwareToolStripMenuItem.Enabled = True
+                streamReader.Close()
+            End Using
         End If
 
     End Sub
@@ -178,6 +180,14 @@ Public Class BootPage
         readTimer.Enabled = False
         readTimer.Interval = 500
         Main.readTimer.Enabled = True
+    End Sub
+
+    Private Sub BootPage_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If readTimer.Enabled Then
+            readTimer.Enabled = False
+            readTimer.Interval = 500
+            Main.readTimer.Enabled = True
+        End If
     End Sub
 
     Private Sub updateStatus()
