@@ -149,7 +149,7 @@ Partial Public Class Main
     Public Function BoschTemp(inVolt As Decimal) As Decimal
         Dim Rx As Decimal = 988
         Dim Rt As Decimal() = {45313, 26114, 15462, 9397, 5896, 3792, 2500, 1707, 1175, 834, 596, 436, 323, 243, 187, 144, 113, 89}
-        Dim Temp As Decimal() = {-99, -30, -20, -10, 0, 10, 20, 30, 40, 50, 60, 70, 80, 90, 100, 110, 120, 130}
+        Dim Temp As Decimal() = {-40, -30, -20, -10, 0, 10, 20, 30, 40, 50, 60, 70, 80, 90, 100, 110, 120, 130}
         ' Sensor resistance is Rx * V / (5 - V). At 0 V this Double division gives 0 rather than
         ' throwing, and at 5 V it gives +Infinity, which clamps to the first table entry.
         Dim Rtn As Double = CDbl(Rx) / (5 / CDbl(inVolt) - 1)
