@@ -256,12 +256,12 @@ Partial Public Class Main
                         If Timer1L > Timer1LOld Then
                             Timer1LSub = Timer1L - Timer1LOld
                         Else
-                            Timer1LSub = 256 ^ 4 - Timer1LOld + Timer1L
+                            Timer1LSub = 256 ^ 4 / 42000 - Timer1LOld + Timer1L
                         End If
                         If Timer1R > Timer1ROld Then
                             Timer1RSub = Timer1R - Timer1ROld
                         Else
-                            Timer1RSub = 256 ^ 4 - Timer1ROld + Timer1R
+                            Timer1RSub = 256 ^ 4 / 42000 - Timer1ROld + Timer1R
                         End If
                     ' This frame has the same layout as 0x6FE for the axle 2 hubs, but it does not
                     ' reset disconnectTimer.
@@ -273,12 +273,12 @@ Partial Public Class Main
                         If Timer2L > Timer2LOld Then
                             Timer2LSub = Timer2L - Timer2LOld
                         Else
-                            Timer2LSub = 256 ^ 4 - Timer2LOld + Timer2L
+                            Timer2LSub = 256 ^ 4 / 42000 - Timer2LOld + Timer2L
                         End If
                         If Timer2R > Timer2ROld Then
                             Timer2RSub = Timer2R - Timer2ROld
                         Else
-                            Timer2RSub = 256 ^ 4 - Timer2ROld + Timer2R
+                            Timer2RSub = 256 ^ 4 / 42000 - Timer2ROld + Timer2R
                         End If
                     Case &H700
                         ' Wheel speed is in tenths of rpm, so bytes 03 E8 give 1000, shown as 100
@@ -315,7 +315,7 @@ Partial Public Class Main
                         ' does not pull it down: 100, 102, 0 and 0 rpm give 202 / 2 = 101. When no
                         ' hub turns, the count falls back to hubs reading positive torque from the
                         ' last 0x701 frame. The sum is then 0, and if no hub reads torque either,
-                        ' the divisor is zero.
+                        ' the divisor is held at 1 so the average is 0.
                         UsedHubs = 0
                         'Figure out connected hubs
                         If RPM1L > 0 Then UsedHubs += 1
@@ -330,7 +330,7 @@ Partial Public Class Main
                         If UsedHubs < 1 Then
                             UsedHubs = HubsWithTorque
                         End If
-                        RPMAverage = (RPM1L + RPM1R + RPM2L + RPM2R) / UsedHubs
+                        RPMAverage = (RPM1L + RPM1R + RPM2L + RPM2R) / Math.Max(UsedHubs, 1)
                         ' RatioTempValue scales hub speed to engine speed, so 101 rpm at a ratio
                         ' of 5 gives 505.
                         EngineRPM = RatioTempValue * RPMAverage
@@ -715,6 +715,8 @@ Partial Public Class Main
                                 ' 142.5.
                                 Chart1.Series(1).Points.AddXY(PointAverageHolder, PointTorqueAvgHolder)
                                 Chart1.Series(2).Points.AddXY(PointAverageHolder, PointTorqueAvgHolder / (0.000140304 * PointAverageHolder))
+                            Else
+                                PointAverageHolder = RPMAverage * RatioTempValue
                             End If
 
                             'Chart2 display
@@ -778,7 +780,10 @@ Partial Public Class Main
                             CANMsg.DATA(6) = 0
                             CANMsg.DATA(7) = 0
                             STRTxMsg = "Tx: STD-0x" & String.Format("{0:X3}", CANMsg.ID)
-                            STRTxMsg += "-" & String.Format("{0:X2}", CANMsg.DATA(7))
+                            Dim TxIndex As Integer
+                            For TxIndex = 0 To 7
+                                STRTxMsg += "-" & String.Format("{0:X2}", CANMsg.DATA(TxIndex))
+                            Next TxIndex
                             LabelTX.Text = STRTxMsg
                             PCANBasic.Write(m_PcanHandle, CANMsg)
 
