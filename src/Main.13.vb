@@ -276,6 +276,7 @@ Partial Public Class Main
         If SecureBoot.ShowDialog = DialogResult.OK Then
             BootPage.Show()
         End If
+        SecureBoot.Dispose()
     End Sub
 
 End Class
