@@ -112,13 +112,11 @@ Partial Public Class Main
         Dim m1 As Double
         Dim m2 As Double
         Dim sumx As UInt32
-        ' These sums are whole-number types, so each running total is rounded after every
-        ' addition. Only sumy and the means below keep fractions.
-        Dim sumx2 As Long = 0
+        Dim sumx2 As Double = 0
         Dim sumy As Double
-        Dim sumxy As Integer = 0
-        Dim sumRpm As Integer = 0
-        Dim sumHp As Integer = 0
+        Dim sumxy As Double = 0
+        Dim sumRpm As Double = 0
+        Dim sumHp As Double = 0
         Dim yAppr As Double
         Dim xMax As Double
         Dim bCopying As Boolean
@@ -142,7 +140,7 @@ Partial Public Class Main
             conv2 = 0.746268656716418#
         End If
         If ComboBoxPowerUnit.SelectedItem = "CV" Then
-            conv2 = 0.986
+            conv2 = 1.0# / 0.986
         End If
 
         TorqueUnit = ComboBoxTorqueUnit.Text
