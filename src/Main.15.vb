@@ -354,18 +354,17 @@ Partial Public Class Main
         Line = Line + TextDecimal6.Text
         PrintLine(1, Line)
 
-        ' These fields come from SelectedItem, while the folder path above uses Text. A name typed
-        ' but not picked from the list gives an empty field here, because '&' turns Nothing into
-        ' "".
+        ' These fields come from Text, the same as the folder path above, so a name typed but not
+        ' picked from the list is saved as well.
         Line = "#CUSTOMER"
         Line = Line + ";"
-        Line = Line & ComboBoxMake.SelectedItem
+        Line = Line + ComboBoxMake.Text
         Line = Line + ";"
-        Line = Line & ComboBoxModel.SelectedItem
+        Line = Line + ComboBoxModel.Text
         Line = Line + ";"
-        Line = Line & ComboBoxName.SelectedItem
+        Line = Line + ComboBoxName.Text
         Line = Line + ";"
-        Line = Line & ComboBoxSession.SelectedItem
+        Line = Line + ComboBoxSession.Text
         PrintLine(1, Line)
 
         Line = "#TESTDETAILS"
