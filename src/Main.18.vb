@@ -287,6 +287,7 @@ Partial Public Class Main
 
         fontnotes.Dispose()
         fontdate.Dispose()
+        fontdetected.Dispose()
 
     End Sub
 
@@ -459,7 +460,7 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Clears Chart1 series 8 to 11 and Chart2 series 2, 5 and 8.
+    ''' Clears Chart1 series 8 to 11 and Chart2 series 6 to 8.
     ''' </summary>
     Private Sub Datafile3ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles Datafile3ToolStripMenuItem1.Click
 
@@ -468,8 +469,8 @@ Partial Public Class Main
         Chart1.Series(10).Points.Clear()
         Chart1.Series(11).Points.Clear()
 
-        Chart2.Series(2).Points.Clear()
-        Chart2.Series(5).Points.Clear()
+        Chart2.Series(6).Points.Clear()
+        Chart2.Series(7).Points.Clear()
         Chart2.Series(8).Points.Clear()
 
         ' TabControl raises SelectedIndexChanged only when the index changes. Stepping through tab
