@@ -417,13 +417,22 @@ Partial Public Class Main
         Chart1.UpdateCursor()
     End Sub
 
+    Private Function SelviliaKeyExists() As Boolean
+        Dim existKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", False)
+        If existKey Is Nothing Then
+            Return False
+        End If
+        existKey.Close()
+        Return True
+    End Function
+
     Private Sub FrictioncoeffNumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles FrictioncoeffNumericUpDown1.ValueChanged
 
         ' Creates the per-user key under HKEY_CURRENT_USER if it is missing, then reopens it
         ' writable. Both branches write the same value. A Decimal from the NumericUpDown is stored
         ' in its string form.
-        If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", False) Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim rKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
 
             rKey.SetValue("FrictioncoeffCorrection", FrictioncoeffNumericUpDown1.Value)
@@ -439,8 +448,8 @@ Partial Public Class Main
 
     Private Sub BarocorrNumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles BarocorrNumericUpDown1.ValueChanged
 
-        If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", False) Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim rKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
 
             rKey.SetValue("BaroPressureCorrectionFactor", BarocorrNumericUpDown1.Value)
@@ -457,8 +466,8 @@ Partial Public Class Main
 
     Private Sub TempCorrNumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles TempCorrNumericUpDown1.ValueChanged
 
-        If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", False) Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim rKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
 
             rKey.SetValue("WeatherTempCorrectionFactor", TempCorrNumericUpDown1.Value)
@@ -473,8 +482,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub AnalogVoltCorrNumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles AnalogVoltCorrNumericUpDown1.ValueChanged
-        If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", False) Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim rKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
 
             rKey.SetValue("AnalogVoltageCorrection", AnalogVoltCorrNumericUpDown1.Value)
@@ -490,8 +499,8 @@ Partial Public Class Main
 
     Private Sub ComboBoxAnalog1CalibSel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAnalog1CalibSel.SelectedIndexChanged
 
-        If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", False) Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
 
             Dim rKey As Microsoft.Win32.RegistryKey =
                 Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
@@ -536,8 +545,8 @@ Partial Public Class Main
 
     Private Sub ComboBoxAnalog2CalibSel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAnalog2CalibSel.SelectedIndexChanged
 
-        If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", False) Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
 
             Dim rKey As Microsoft.Win32.RegistryKey =
                 Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
