@@ -16,8 +16,8 @@ Partial Public Class Main
     ''' were.
     ''' </summary>
     Private Sub ComboBoxAnalog3CalibSel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAnalog3CalibSel.SelectedIndexChanged
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             newKey.SetValue("Analog3CalibrationSelection", ComboBoxAnalog3CalibSel.Text)
             newKey.Close()
@@ -46,8 +46,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub ComboBoxLossMode_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxLossMode.SelectedIndexChanged
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             newKey.SetValue("LossMode", ComboBoxLossMode.Text)
             newKey.Close()
@@ -62,8 +62,8 @@ Partial Public Class Main
     ''' Same save-then-toggle order as the Analog3 handler, applied to the Analog4 inputs.
     ''' </summary>
     Private Sub ComboBoxAnalog4CalibSel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxAnalog4CalibSel.SelectedIndexChanged
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             newKey.SetValue("Analog4CalibrationSelection", ComboBoxAnalog4CalibSel.Text)
             newKey.Close()
@@ -91,9 +91,9 @@ Partial Public Class Main
 
 #Region "Idle mode timer, used to tick EMU data at correct interval"
     ''' <summary>
-    ''' Each tick sends the RPM step on 0x784. When all four RPM values are zero, it also sends
-    ''' physics (0x787), test mode (0x785), option flags (0x788) and CANPlex base ID (0x789), in
-    ''' that order.
+    ''' Each tick sends the RPM step on 0x784. When all four RPM values are zero, and every
+    ''' eleventh tick otherwise, it also sends physics (0x787), test mode (0x785), option flags
+    ''' (0x788) and CANPlex base ID (0x789), in that order.
     ''' </summary>
     Private Sub IdleTimer_Tick(sender As Object, e As EventArgs) Handles IdleTimer.Tick
         Dim msg As TPCANMsg
@@ -130,9 +130,9 @@ Partial Public Class Main
         If IdleTicks > 10 Then
             IdleTicks = 0
         End If
-        ' And binds tighter than Or, so this reads as (all four RPM values zero) Or IdleTicks >
-        ' 10. VB And/Or evaluate every operand.
-        If RPM1L = 0 And RPM1R = 0 And RPM2L = 0 And RPM2R = 0 Or IdleTicks > 10 Then
+        ' And binds tighter than Or, so this reads as (all four RPM values zero) Or IdleTicks =
+        ' 0, which holds on the tick where the counter just wrapped. VB And/Or evaluate every operand.
+        If RPM1L = 0 And RPM1R = 0 And RPM2L = 0 And RPM2R = 0 Or IdleTicks = 0 Then
             msg = New TPCANMsg() With {.DATA = CType(Array.CreateInstance(GetType(Byte), 8), Byte())}
             msg.ID = &H787
             msg.LEN = 8
@@ -165,10 +165,11 @@ Partial Public Class Main
             msg.LEN = 8
             msg.MSGTYPE = TPCANMessageType.PCAN_MESSAGE_STANDARD
             msg.DATA(0) = 0
-            ' The periodic resend carries only 3 or 0. The multipoint handler sends 2, but a
-            ' multipoint selection goes out here as 0.
+            ' The periodic resend carries 3, 2 or 0, matching the codes the mode handlers send.
             If DrivesSimulationRadioButton16.Checked Then
                 msg.DATA(1) = 3
+            ElseIf MultipointRampRadioButton15.Checked Then
+                msg.DATA(1) = 2
             Else
                 msg.DATA(1) = 0
             End If
@@ -322,8 +323,8 @@ Partial Public Class Main
 #End Region
 
     Private Sub CheckBoxCANPlex_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxCANPlex.CheckedChanged
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             ' SetValue stores a Boolean as the string "True" or "False", so readers must parse it
             ' back.
@@ -338,8 +339,8 @@ Partial Public Class Main
 
 #Region "NumericUpDownCANPlexBaseID_ValueChanged is the remember feature save function"
     Private Sub NumericUpDownCANPlexBaseID_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDownCANPlexBaseID.ValueChanged
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             ' A Decimal value is stored as its string form, not as a DWORD.
             newKey.SetValue("NumericUpDownCANPlexBaseID", NumericUpDownCANPlexBaseID.Value)
@@ -358,8 +359,8 @@ Partial Public Class Main
         If ComboBoxExternalRPMSource.SelectedItem = "None" Then
             LabelExternalRPMChannel.Text = "Measured Real-time RPM: ---"
         End If
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             ' SetValue throws ArgumentNullException if nothing is selected.
             newKey.SetValue("ExternalRPMSource", ComboBoxExternalRPMSource.SelectedItem)
@@ -373,8 +374,8 @@ Partial Public Class Main
 #End Region
 
     Private Sub NumericUpDownExternalRPMMathVal_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDownExternalRPMMathVal.ValueChanged
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             newKey.SetValue("ExternalRPMMathVal", NumericUpDownExternalRPMMathVal.Value)
             newKey.Close()
@@ -392,8 +393,8 @@ Partial Public Class Main
         Else
             NumericUpDownExternalRPMMathVal.Visible = True
         End If
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             newKey.SetValue("ExternalRPMMathSel", ComboBoxExternalRPMMathSel.SelectedItem)
             newKey.Close()
@@ -406,8 +407,8 @@ Partial Public Class Main
 
 #Region "Calibrations theoretically chosen with ComboboxStandardSel"
     Private Sub ComboBoxStandardSel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxStandardSel.SelectedIndexChanged
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then
-            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then
+            My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
             Dim newKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia", True)
             newKey.SetValue("ComboBoxStandardSel", ComboBoxStandardSel.SelectedItem)
             newKey.Close()
