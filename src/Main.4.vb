@@ -251,6 +251,8 @@ Partial Public Class Main
         '
         Me.UrHubTargetSpeedToolStripMenuItem.Name = "UrHubTargetSpeedToolStripMenuItem"
         Me.UrHubTargetSpeedToolStripMenuItem.Size = New System.Drawing.Size(181, 22)
+        Me.UrHubTargetSpeedToolStripMenuItem.Tag = "Hub Target Speed"
+        Me.UrHubTargetSpeedToolStripMenuItem.Text = "Hub Target Speed"
         '
         'UrHub1LSpeedToolStripMenuItem
         '
