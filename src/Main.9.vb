@@ -119,9 +119,8 @@ Partial Public Class Main
                     End If
                 Case "Measured Eng. RPM"
                     If Values.Length > 66 Then
-                        ' The raw field is converted by the current culture without the separator
-                        ' swap that CcDbl does.
-                        GetData = Values(66)
+                        ' The raw field is converted through CcDbl with its separator swap.
+                        GetData = CcDbl(Values(66))
                     Else
                         GetData = 0
                     End If
@@ -131,19 +130,19 @@ Partial Public Class Main
                     GetData = Format(tempRPM, "#0")
                 Case "Knock Level 1"
                     If Values.Length > 67 Then
-                        GetData = Values(67)
+                        GetData = CcDbl(Values(67))
                     Else
                         GetData = 0
                     End If
                 Case "Knock Level 2"
                     If Values.Length > 68 Then
-                        GetData = Values(68)
+                        GetData = CcDbl(Values(68))
                     Else
                         GetData = 0
                     End If
                 Case "Knock Treshold"
                     If Values.Length > 69 Then
-                        GetData = Values(69)
+                        GetData = CcDbl(Values(69))
                     Else
                         GetData = 0
                     End If
