@@ -160,10 +160,10 @@ Partial Public Class Main
         e.Graphics.DrawString(((DateTime.Now.ToString("yyyy-MM-dd@HH")) _
                                + "H" + (DateTime.Now.ToString("mm")) _
                                + "min" + (DateTime.Now.ToString("ss"))) & "sec" + Environment.NewLine +
-                               ComboBoxMake.SelectedItem + Environment.NewLine +
-                               ComboBoxModel.SelectedItem + Environment.NewLine +
-                               ComboBoxName.SelectedItem + Environment.NewLine +
-                               ComboBoxSession.SelectedItem + Environment.NewLine +
+                               ComboBoxMake.Text + Environment.NewLine +
+                               ComboBoxModel.Text + Environment.NewLine +
+                               ComboBoxName.Text + Environment.NewLine +
+                               ComboBoxSession.Text + Environment.NewLine +
                                "Operator: " & TextBoxOperator.Text + Environment.NewLine +
                                "VIN:" & TextBoxVin.Text + Environment.NewLine +
                                "Register:" & TextBoxRegister.Text + Environment.NewLine +
