@@ -336,9 +336,9 @@ Version0:
         Chart1.Series(5).Points.Clear()
         Chart1.Series(6).Points.Clear()
         Chart1.Series(7).Points.Clear()
-        Chart2.Series(1).Points.Clear()
+        Chart2.Series(3).Points.Clear()
         Chart2.Series(4).Points.Clear()
-        Chart2.Series(7).Points.Clear()
+        Chart2.Series(5).Points.Clear()
 
         ' Same tab 0 then tab 3 switch as after a load, so the cleared series are shown
         ' immediately.
