@@ -54,8 +54,19 @@ Public Class BootTests
 
             WhenShown(Function(f) TypeOf f Is SecureBoot, Sub(f) DirectCast(f, SecureBoot).ButtonOK.PerformClick())
             main.BootloaderToolStripMenuItem.PerformClick()
-            Assert.True(My.MyProject.Forms.BootPage.Visible)
-            My.MyProject.Forms.BootPage.Close()
+            Dim page = My.MyProject.Forms.BootPage
+            Assert.True(page.Visible)
+
+            ' Closed while it waits for the controller, it hands the bus back to the main window.
+            Dim hex = Path.Combine(Home, "firmware.hex")
+            IO.File.WriteAllLines(hex, {":020000040000FA", ":00000001FF"})
+            ChooseFile(hex)
+            page.SelectFirmwareToWriteToolStripMenuItem.PerformClick()
+            main.readTimer.Enabled = True
+            page.WriteFirmwareToolStripMenuItem.PerformClick()
+            Assert.False(main.readTimer.Enabled)
+            page.Close()
+            Assert.True(main.readTimer.Enabled)
         Finally
             main.Close()
         End Try

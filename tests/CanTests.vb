@@ -18,7 +18,10 @@ Public Class CanTests
         "714 09 C4 00 00 00 00 00 00",
         "701 02 D3 02 D3 02 D3 02 D3",
         "701 02 D3 02 D3 02 D3 02 D3",
-        "701 02 D3 02 D3 02 D3 02 D3"}
+        "701 02 D3 02 D3 02 D3 02 D3",
+        "",
+        "701 00 00 00 00 00 00 00 00",
+        "700 00 00 00 00 00 00 00 00"}
 
     Private Shared Function Connected(ParamArray frames As String()) As Main
         NewDataRoot()
@@ -88,6 +91,18 @@ Public Class CanTests
             Assert.Equal("Real Time Brake Temperature Value = 81.5 °C", form.LabelBrakeTemp1L.Text)
             Assert.Equal("Air Temp.: 23 °C", form.LabelAirTemp.Text)
             Assert.Equal("Baro Press.: 1013 mB", form.LabelBaroPress.Text)
+
+            ' While the hubs turn, every eleventh idle tick sends the configuration again.
+            Dim tx = Path.Combine(Home, "tx.txt")
+            IO.File.WriteAllText(tx, "")
+            For i = 1 To 11
+                Tick(form.IdleTimer)
+            Next
+            Assert.Single(IO.File.ReadAllLines(tx), Function(l) l.StartsWith("787"))
+
+            ' At rest, no hub turning and none loaded: engine rpm 0.
+            Tick(form.readTimer)
+            Assert.Equal("0", form.LabelRPMRealTime.Text)
         Finally
             form.Close()
         End Try
@@ -107,6 +122,10 @@ Public Class CanTests
             IO.File.WriteAllText(tx, "")
             form.MultipointRampRadioButton15.Checked = True
             Assert.Equal("785 00 02 00 00 00 00 00 00", IO.File.ReadAllLines(tx).Single())
+            ' The idle resend keeps that mode.
+            IO.File.WriteAllText(tx, "")
+            Tick(form.IdleTimer)
+            Assert.Contains("785 00 02 00 00 00 00 00 00", IO.File.ReadAllLines(tx))
 
             ' The controller echoes other PID gains than the boxes hold: 0x780 sends the boxes'.
             IO.File.WriteAllText(tx, "")

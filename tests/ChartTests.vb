@@ -17,6 +17,12 @@ Public Class ChartTests
             Assert.Equal(Int(peak.XValue).ToString(), label.Groups(2).Value)
             Dim torque = form.Chart1.Series(2).Points.OrderByDescending(Function(p) p.YValues(0)).First()
             Assert.Matches("^\d+ NM @ " & Int(torque.XValue) & " RPM$", form.LabelT1.Text)
+
+            ' One HP is 1 / 0.986 CV.
+            Dim hp = peak.YValues(0)
+            form.ComboBoxPowerUnit.SelectedItem = "CV"
+            Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
+            Assert.Equal(hp / 0.986, form.Chart1.Series(1).Points.Max(Function(p) p.YValues(0)), 6)
         Finally
             form.Close()
         End Try

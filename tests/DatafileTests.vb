@@ -49,18 +49,19 @@ Public Class DatafileTests
             form.ComboBoxMake.SelectedItem = "Alpine"
             form.ComboBoxModel.SelectedItem = "A110"
             form.ComboBoxName.SelectedItem = "Jean"
-            form.ComboBoxSession.SelectedItem = "S1"
+            ' A new session, typed and not picked from the list.
+            form.ComboBoxSession.Text = "S2"
             form.TextBoxCompany.Text = "Hub Works"
             form.TextBoxAnalogName1.Text = "Oil temp"
             form.RichTextBoxNotes.Text = "Second pull"
             form.TabControl1.SelectedIndex = 7
             Raise(form.TabEndOfTest, "OnEnter", EventArgs.Empty)
-            Assert.StartsWith("c:\Selvilia\Datafiles\Alpine\A110\Jean\S1\", form.RichTextBoxNameFile.Text)
+            Assert.StartsWith("c:\Selvilia\Datafiles\Alpine\A110\Jean\S2\", form.RichTextBoxNameFile.Text)
             ' Saving stays behind the licence: the test enables the button itself.
             Assert.False(form.ButtonSaveDatafile.Enabled)
             form.ButtonSaveDatafile.Enabled = True
             Raise(form.ButtonSaveDatafile, "OnClick", EventArgs.Empty)
-            saved = Directory.GetFiles(Path.Combine(Root, "Datafiles", "Alpine", "A110", "Jean", "S1")).Single()
+            saved = Directory.GetFiles(Path.Combine(Root, "Datafiles", "Alpine", "A110", "Jean", "S2")).Single()
         Finally
             form.Close()
         End Try
@@ -73,6 +74,7 @@ Public Class DatafileTests
             Assert.Equal("Hub Works", again.TextBoxCompany.Text)
             Assert.Equal("Oil temp", again.TextBoxAnalogName1.Text)
             Assert.Equal("Second pull", again.RichTextBoxNotes.Text.TrimEnd())
+            Assert.Equal("S2", again.ComboBoxSession.Text)
             Assert.Equal(251, again.Chart1.Series(0).Points.Count)
             Assert.Equal(950.0, again.Chart1.Series(0).Points(140).XValue)
         Finally
