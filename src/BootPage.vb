@@ -100,7 +100,7 @@ Public Class BootPage
         Dim TimestampVar As TPCANTimestamp
 
         ' Each tick drains every queued message.
-        While PCANBasic.Read(81, TPCANMsgVar, TimestampVar) = TPCANStatus.PCAN_ERROR_OK
+        While PCANBasic.Read(m_PcanHandle, TPCANMsgVar, TimestampVar) = TPCANStatus.PCAN_ERROR_OK
 
             If TPCANMsgVar.ID = &H103 And statusBoot = 2 Then
                 statusBoot = 21

@@ -99,7 +99,7 @@ Partial Public Class Main
         Dim msg As TPCANMsg
         Dim txText As String = ""
         ' An eight-byte buffer to match LEN = 8. Every byte is assigned below before the write.
-        msg = New TPCANMsg() With {.DATA = CType(Array.CreateInstance(GetType(Byte), 8), Byte())}
+        msg = New TPCANMsg() With {.DATA = New Byte(7) {}}
         IdleTicks += 1
         msg.ID = &H784
         msg.LEN = 8
@@ -124,8 +124,7 @@ Partial Public Class Main
         txText &= "-"
         txText &= String.Format("{0:X2}", msg.DATA(7))
         LabelTX.Text = txText
-        ' CUShort throws if m_PcanHandle is outside 0 to 65535.
-        PCANBasic.Write(CUShort(m_PcanHandle), msg)
+        PCANBasic.Write(m_PcanHandle, msg)
         ' IdleTicks wraps after it passes 10, keeping the counter small between ticks.
         If IdleTicks > 10 Then
             IdleTicks = 0
@@ -133,7 +132,7 @@ Partial Public Class Main
         ' And binds tighter than Or, so this reads as (all four RPM values zero) Or IdleTicks =
         ' 0, which holds on the tick where the counter just wrapped. VB And/Or evaluate every operand.
         If RPM1L = 0 And RPM1R = 0 And RPM2L = 0 And RPM2R = 0 Or IdleTicks = 0 Then
-            msg = New TPCANMsg() With {.DATA = CType(Array.CreateInstance(GetType(Byte), 8), Byte())}
+            msg = New TPCANMsg() With {.DATA = New Byte(7) {}}
             msg.ID = &H787
             msg.LEN = 8
             msg.MSGTYPE = TPCANMessageType.PCAN_MESSAGE_STANDARD
@@ -157,7 +156,7 @@ Partial Public Class Main
             txText &= "-"
             txText &= String.Format("{0:X2}", msg.DATA(7))
             LabelTX.Text = txText
-            PCANBasic.Write(CUShort(m_PcanHandle), msg)
+            PCANBasic.Write(m_PcanHandle, msg)
 
             ' msg is reused from 0x787. Every data byte is reassigned below, so none of the
             ' physics values carry over.
@@ -183,7 +182,7 @@ Partial Public Class Main
             txText &= "-"
             txText &= String.Format("{0:X2}", msg.DATA(7))
             LabelTX.Text = txText
-            PCANBasic.Write(CUShort(m_PcanHandle), msg)
+            PCANBasic.Write(m_PcanHandle, msg)
 
             msg.ID = &H788
             msg.LEN = 8
@@ -211,7 +210,7 @@ Partial Public Class Main
             txText &= "-"
             txText &= String.Format("{0:X2}", msg.DATA(7))
             LabelTX.Text = txText
-            PCANBasic.Write(CUShort(m_PcanHandle), msg)
+            PCANBasic.Write(m_PcanHandle, msg)
 
             msg.ID = &H789
             msg.LEN = 8
@@ -233,7 +232,7 @@ Partial Public Class Main
             txText &= "-"
             txText &= String.Format("{0:X2}", msg.DATA(7))
             LabelTX.Text = txText
-            PCANBasic.Write(CUShort(m_PcanHandle), msg)
+            PCANBasic.Write(m_PcanHandle, msg)
         End If
     End Sub
 #End Region
@@ -244,7 +243,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub RadioButton17_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton17.CheckedChanged
         If RadioButton17.Checked Then
-            Dim msg As TPCANMsg = New TPCANMsg() With {.DATA = CType(Array.CreateInstance(GetType(Byte), 8), Byte())}
+            Dim msg As TPCANMsg = New TPCANMsg() With {.DATA = New Byte(7) {}}
             msg.ID = &H785
             msg.LEN = 8
             msg.MSGTYPE = TPCANMessageType.PCAN_MESSAGE_STANDARD
@@ -260,7 +259,7 @@ Partial Public Class Main
             txText &= "-"
             txText &= String.Format("{0:X2}", msg.DATA(7))
             LabelTX.Text = txText
-            PCANBasic.Write(CUShort(m_PcanHandle), msg)
+            PCANBasic.Write(m_PcanHandle, msg)
         End If
     End Sub
 
@@ -269,7 +268,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub DrivesSimulationRadioButton16_CheckedChanged(sender As Object, e As EventArgs) Handles DrivesSimulationRadioButton16.CheckedChanged
         If DrivesSimulationRadioButton16.Checked Then
-            Dim msg As TPCANMsg = New TPCANMsg() With {.DATA = CType(Array.CreateInstance(GetType(Byte), 8), Byte())}
+            Dim msg As TPCANMsg = New TPCANMsg() With {.DATA = New Byte(7) {}}
             msg.ID = &H785
             msg.LEN = 8
             msg.MSGTYPE = TPCANMessageType.PCAN_MESSAGE_STANDARD
@@ -285,7 +284,7 @@ Partial Public Class Main
             txText &= "-"
             txText &= String.Format("{0:X2}", msg.DATA(7))
             LabelTX.Text = txText
-            PCANBasic.Write(CUShort(m_PcanHandle), msg)
+            PCANBasic.Write(m_PcanHandle, msg)
         End If
     End Sub
 
@@ -294,7 +293,7 @@ Partial Public Class Main
     ''' </summary>
     Private Sub MultipointRampRadioButton15_CheckedChanged(sender As Object, e As EventArgs) Handles MultipointRampRadioButton15.CheckedChanged
         If MultipointRampRadioButton15.Checked Then
-            Dim msg As TPCANMsg = New TPCANMsg() With {.DATA = CType(Array.CreateInstance(GetType(Byte), 8), Byte())}
+            Dim msg As TPCANMsg = New TPCANMsg() With {.DATA = New Byte(7) {}}
             msg.ID = &H785
             msg.LEN = 8
             msg.MSGTYPE = TPCANMessageType.PCAN_MESSAGE_STANDARD
@@ -310,7 +309,7 @@ Partial Public Class Main
             txText &= "-"
             txText &= String.Format("{0:X2}", msg.DATA(7))
             LabelTX.Text = txText
-            PCANBasic.Write(CUShort(m_PcanHandle), msg)
+            PCANBasic.Write(m_PcanHandle, msg)
         End If
     End Sub
 
