@@ -30,7 +30,7 @@ Partial Public Class Main
     Private Sub TestDetailsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TestDetailsToolStripMenuItem.Click
         TabControl1.SelectedIndex = 1
     End Sub
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles RealTimeToolStripMenuItem.Click
+    Private Sub RealTimeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RealTimeToolStripMenuItem.Click
         TabControl1.SelectedIndex = 2
     End Sub
     Private Sub GraphsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles GraphsToolStripMenuItem1.Click

@@ -422,7 +422,7 @@ Partial Public Class Main
     Private Sub GroupBox16_Enter(sender As Object, e As EventArgs) Handles GroupBox16.Enter
     End Sub
 
-    Private Sub ValintatestiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LabelBigLower.Click, LabelTopRight.Click, LabelLowerLeft.Click, LabelLowerRight.Click, LabelTopLeft.Click, LabelBigUpper.Click
+    Private Sub DashboardLabel_Click(sender As Object, e As EventArgs) Handles LabelBigLower.Click, LabelTopRight.Click, LabelLowerLeft.Click, LabelLowerRight.Click, LabelTopLeft.Click, LabelBigUpper.Click
         ' Source is set before Show so the form knows which label was clicked. sender.name is
         ' resolved at run time through late binding.
         My.Forms.SelectionForm.Source = sender.name

@@ -377,7 +377,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Keeps the main window at 0,0, the top left corner of the screen
     ''' </summary>
-    Private Sub Form1_Move(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Move
+    Private Sub Main_Move(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Move
         ' Any move snaps the window back to the screen's top-left corner, so it cannot be dragged
         ' elsewhere.
         Me.Location = New Point(0, 0)
