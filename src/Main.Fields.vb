@@ -6,6 +6,11 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.Data.SqlClient
 Imports Microsoft.SqlServer.Server
 Imports System.Windows
+Imports System.Windows.Forms.VisualStyles
+Imports System.Runtime.CompilerServices
+Imports System.Deployment.Application    'for My.Application.Deployment
+Imports System.Security.Principal
+Imports Microsoft.VisualBasic.FileIO
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
@@ -200,5 +205,9 @@ Partial Public Class Main
             MyBase.Dispose(disposing)
         End Try
     End Sub
+
+#Region "Form Generated"
+
+#End Region
 
 End Class

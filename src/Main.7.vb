@@ -1,8 +1,0 @@
-Partial Public Class Main
-    Inherits Form
-
-#Region "Form Generated"
-
-#End Region
-
-End Class
