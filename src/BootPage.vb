@@ -66,7 +66,6 @@ Public Class BootPage
                 statusBoot = 1
                 updateStatus()
                 WriteFirmwareToolStripMenuItem.Enabled = True
-                streamReader.Close()
             End Using
         End If
 
@@ -185,7 +184,6 @@ Public Class BootPage
     Private Sub BootPage_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         If readTimer.Enabled Then
             readTimer.Enabled = False
-            readTimer.Interval = 500
             Main.readTimer.Enabled = True
         End If
     End Sub
