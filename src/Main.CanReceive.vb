@@ -716,7 +716,7 @@ Partial Public Class Main
                                 Chart1.Series(1).Points.AddXY(PointAverageHolder, PointTorqueAvgHolder)
                                 Chart1.Series(2).Points.AddXY(PointAverageHolder, PointTorqueAvgHolder / (0.000140304 * PointAverageHolder))
                             Else
-                                PointAverageHolder = RPMAverage * RatioTempValue
+                                PointAverageHolder = EngineRPM
                             End If
 
                             'Chart2 display
