@@ -220,7 +220,7 @@ Partial Public Class Main
         Reader.Close()
 
         ' Creates the settings key on first run so the reads below have a key to open.
-        If Registry.CurrentUser.OpenSubKey("SOFTWARE\Selvilia") Is Nothing Then My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia")
+        If Not SelviliaKeyExists() Then My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\Selvilia").Close()
         If Registry.CurrentUser.GetValue("SOFTWARE\Selvilia", "WeatherTempCorrectionFactor", RegistryValueOptions.None) IsNot Nothing Then
             ' Every value falls back to the default given here when absent from the key. Each is read
             ' through a handle of its own: under Mono, the change handlers closing theirs would leave
