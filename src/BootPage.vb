@@ -43,8 +43,6 @@ Public Class BootPage
                     programCode(count) = "255"  'empty flash
                 Next
 
-                ' This first line is read and never parsed.
-                cmdLine = streamReader.ReadLine()
                 While Not streamReader.EndOfStream
                     cmdLine = streamReader.ReadLine()
                     'Explode I8H file (standard format) to array

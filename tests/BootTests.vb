@@ -3,9 +3,9 @@ Public Class BootTests
     <Fact>
     Public Sub FirmwareIsFlashedBlockByBlockAndAWrongEchoIsSentAgain()
         NewDataRoot()
-        ' The first line is never parsed; then 8 bytes at 0x0000, 4 bytes at 0x1000, the end.
+        ' 8 bytes at 0x0000 on the first line, 4 bytes at 0x1000, the end.
         Dim hex = Path.Combine(Home, "firmware.hex")
-        IO.File.WriteAllLines(hex, {":020000040000FA", ":080000000102030405060708D4", ":04100000A1A2A3A4F2", ":00000001FF"})
+        IO.File.WriteAllLines(hex, {":080000000102030405060708D4", ":04100000A1A2A3A4F2", ":00000001FF"})
         Dim tx = Bus("103 00 00 00 00 00 00 00 00", "",
                      "105 00 00 00 00 00 00 00 00", "",
                      "115 00 00 01 02 03 04", "",
