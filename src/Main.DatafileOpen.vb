@@ -40,9 +40,10 @@ Partial Public Class Main
             ' Nothing compares equal to an empty string, so the first test against "#DATAS" passes
             ' and the skip loop starts.
             ReadLine = Nothing
-            ' Series 4 is cleared only after the dialog returns OK, so cancelling keeps the
-            ' current comparison curve.
+            ' Series 4 and the notes are cleared only after the dialog returns OK, so cancelling
+            ' keeps the current comparison.
             Chart1.Series(4).Points.Clear()
+            RichTextBoxNotes2.Text = ""
 
             'I'm reading up to reach "#DATAS";
             While ReadText.Peek <> -1 And ReadLine <> "#DATAS"

@@ -21,8 +21,10 @@ Partial Public Class Main
             Dim Reader As IO.StreamReader = IO.File.OpenText(Dialog.FileName)
             Dim LineFromFile As String = Nothing
 
-            ' Clear first so a second load replaces this series instead of appending to it.
+            ' Clear first so a second load replaces this series and its notes instead of appending
+            ' to them.
             Chart1.Series(8).Points.Clear()
+            RichTextBoxNotes3.Text = ""
 
             ' Skip header lines up to and including the "#DATAS" marker. If the marker is missing,
             ' the reader reaches the end and the later loops add nothing.
@@ -77,8 +79,7 @@ Partial Public Class Main
                             Continue Do
                         Case "#NOTES"
                             ' Notes run until the next '#' line or the end of the file, each line
-                            ' followed by a carriage return. RichTextBoxNotes3 is not cleared, so
-                            ' loading again appends.
+                            ' followed by a carriage return.
                             Do Until Reader.Peek = -1 Or Reader.Peek = 35
                                 LineFromFile = Reader.ReadLine
                                 RichTextBoxNotes3.AppendText(LineFromFile & Chr(13))

@@ -87,11 +87,21 @@ Public Class DatafileTests
         NewDataRoot()
         WriteDatafile("UnnammedTests/LastTest.SelviliaDatafile")
         Dim second = WriteDatafile("Datafiles/Alpine/run2.SelviliaDatafile", 80)
+        IO.File.WriteAllText(second, IO.File.ReadAllText(second).Replace("#NOTES" & vbCrLf, "#NOTES" & vbCrLf & "Run two" & vbCrLf))
         Dim form = StartMain()
         Try
             ChooseFile(second)
             form.Datafile2ToolStripMenuItem.PerformClick()
             Assert.Equal(3, form.TabControl1.SelectedIndex)
+            ' Loaded again, as file 2 and twice as file 3, each keeps one copy of the notes.
+            Dim notes = form.RichTextBoxNotes2.Text
+            Assert.StartsWith("Run two", notes)
+            For Each item In {form.Datafile2ToolStripMenuItem, form.Datafile3ToolStripMenuItem, form.Datafile3ToolStripMenuItem}
+                ChooseFile(second)
+                item.PerformClick()
+            Next
+            Assert.Equal(notes, form.RichTextBoxNotes2.Text)
+            Assert.Equal(notes, form.RichTextBoxNotes3.Text)
             Raise(form.TabGraph, "OnEnter", EventArgs.Empty)
             Assert.Equal(251, form.Chart1.Series(4).Points.Count)
             Dim peak1 = form.Chart1.Series(1).Points.Max(Function(p) p.YValues(0))
