@@ -17,9 +17,9 @@ Partial Public Class Main
     ''' all live values, gauges, logging and settings write-back happen in this one method.
     ''' </summary>
     Private Sub ReadTimer_Tick(sender As Object, e As EventArgs) Handles readTimer.Tick
-        ' Any runtime error jumps to endGoTo and ends the whole tick silently, for example CDbl on
-        ' an empty or non-numeric calibration box. The rest of the current frame's handling is
-        ' skipped. Frames still queued in the adapter are left for the next tick.
+        ' Any runtime error jumps to endGoTo and ends the whole tick silently. The rest of the
+        ' current frame's handling is skipped. Frames still queued in the adapter are left for the
+        ' next tick.
         On Error GoTo endGoTo
         Dim CANMsg As TPCANMsg
         CANMsg = New TPCANMsg

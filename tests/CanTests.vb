@@ -100,8 +100,11 @@ Public Class CanTests
             Next
             Assert.Single(IO.File.ReadAllLines(tx), Function(l) l.StartsWith("787"))
 
-            ' At rest, no hub turning and none loaded: engine rpm 0.
+            ' At rest, no hub turning and none loaded: engine rpm 0. An emptied calibration box
+            ' reads 0, and the frames after the load cells' are still taken.
+            form.TextBoxLoadCell1LRaw1.Text = ""
             Tick(form.readTimer)
+            Assert.Equal("0", form.TextBoxLoadCell1LRaw1.Text)
             Assert.Equal("0", form.LabelRPMRealTime.Text)
         Finally
             form.Close()
